@@ -138,9 +138,9 @@ Partial Public Class Form1
             laenger = Len(SaveFileDialog1.FileName)
             dateiname = ""
             i = laenger - 1
-            ' Walks back to the last backslash so the title shows only the file name, for example
+            ' Walks back to the last path separator so the title shows only the file name, for example
             ' "C:\a\x.mkg" gives "x.mkg". This relies on the dialog returning a full path.
-            Do While SaveFileDialog1.FileName.Chars(i) <> "\"
+            Do While SaveFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                 i -= 1
             Loop
             For j = i + 1 To laenger - 1
@@ -232,7 +232,7 @@ Partial Public Class Form1
             laenger = Len(OpenFileDialog1.FileName)
             dateiname = ""
             i = laenger - 1
-            Do While OpenFileDialog1.FileName.Chars(i) <> "\"
+            Do While OpenFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                 i -= 1
             Loop
 
@@ -281,7 +281,7 @@ Partial Public Class Form1
                 laenger = Len(SaveFileDialog1.FileName)
                 i = laenger - 1
                 dateiname = ""
-                Do While SaveFileDialog1.FileName.Chars(i) <> "\"
+                Do While SaveFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                     i -= 1
                 Loop
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
             laenger = Len(OpenFileDialog1.FileName)
             i = laenger - 1
             dateiname = ""
-            Do While OpenFileDialog1.FileName.Chars(i) <> "\"
+            Do While OpenFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                 i -= 1
             Loop
 

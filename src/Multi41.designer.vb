@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Multi41
     Inherits System.Windows.Forms.Form
 
@@ -2051,7 +2052,7 @@ Partial Class Multi41
         'ComboBox_Aus4
         Me.ComboBox_Aus4.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ComboBox_Aus4.FormattingEnabled = True
-        Me.ComboBox_Aus4.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "Leistungsfaktor cos phi Summe"})
+        Me.ComboBox_Aus4.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "cos phi Summe"})
         Me.ComboBox_Aus4.Location = New System.Drawing.Point(231, 498)
         Me.ComboBox_Aus4.MaxDropDownItems = 11
         Me.ComboBox_Aus4.Name = "ComboBox_Aus4"
@@ -2061,7 +2062,7 @@ Partial Class Multi41
         'ComboBox_Aus3
         Me.ComboBox_Aus3.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ComboBox_Aus3.FormattingEnabled = True
-        Me.ComboBox_Aus3.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "Leistungsfaktor cos phi Summe"})
+        Me.ComboBox_Aus3.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "cos phi Summe"})
         Me.ComboBox_Aus3.Location = New System.Drawing.Point(231, 377)
         Me.ComboBox_Aus3.MaxDropDownItems = 11
         Me.ComboBox_Aus3.Name = "ComboBox_Aus3"
@@ -2071,7 +2072,7 @@ Partial Class Multi41
         'ComboBox_Aus2
         Me.ComboBox_Aus2.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ComboBox_Aus2.FormattingEnabled = True
-        Me.ComboBox_Aus2.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "Leistungsfaktor cos phi Summe"})
+        Me.ComboBox_Aus2.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "cos phi Summe"})
         Me.ComboBox_Aus2.Location = New System.Drawing.Point(231, 256)
         Me.ComboBox_Aus2.MaxDropDownItems = 11
         Me.ComboBox_Aus2.Name = "ComboBox_Aus2"
@@ -2081,7 +2082,7 @@ Partial Class Multi41
         'ComboBox_Aus1
         Me.ComboBox_Aus1.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ComboBox_Aus1.FormattingEnabled = True
-        Me.ComboBox_Aus1.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "Leistungsfaktor cos phi Summe"})
+        Me.ComboBox_Aus1.Items.AddRange(New Object() {"Strom L1", "Strom L2", "Strom L3", "Spannung L1-N/L1-L2", "Spannung L2-N/L2-L3", "Spannung L3-N/L3-L1", "Frequenz", "Wirkleistung Summe", "Blindleistung Summe", "Scheinleistung Summe", "cos phi Summe"})
         Me.ComboBox_Aus1.Location = New System.Drawing.Point(231, 140)
         Me.ComboBox_Aus1.MaxDropDownItems = 11
         Me.ComboBox_Aus1.Name = "ComboBox_Aus1"
@@ -2743,4 +2744,81 @@ Partial Class Multi41
         Me.PerformLayout()
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents EnglischToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Friend WithEvents KonfigSendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KonfigurationAuslesenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label_Info As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_AnCos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_AnVA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_AnVAR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_AnWatt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_EndCos As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_EndVA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_EndVAR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_EndWatt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_A10_zwei As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_A11_zwei As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_A8_zwei As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_A9_zwei As System.Windows.Forms.RadioButton
+    Friend WithEvents SpracheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox_Hostname As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -54,7 +54,7 @@ Partial Public Class Multi41
     ''' cancels the close. Yes ends the whole process with End, so every other open window closes
     ''' too. deu_eng False shows the English text and True the German text.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If deu_eng = False Then
             If MsgBox("Note, any data not saved will be lost!" & vbLf & "Do you want to close the program?", (MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical + MsgBoxStyle.Question)) = MsgBoxResult.No Then
@@ -72,7 +72,7 @@ Partial Public Class Multi41
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' For device type 3 the outputs tab is removed, and the title and host hint are set for
         ' that type.
         If Gerätetyp = 3 Then
@@ -178,10 +178,10 @@ Partial Public Class Multi41
             I = Len(S)
             dateiname = ""
 
-            ' Scans back to the last backslash to keep only the file name for the title, e.g.
+            ' Scans back to the last path separator to keep only the file name for the title, e.g.
             ' "C:\cfg\a.mkg" gives "a.mkg".
             Dim X1 As Integer = I - 1
-            Do While S(X1) <> "\"
+            Do While S(X1) <> IO.Path.DirectorySeparatorChar
                 X1 = X1 - 1
             Loop
             For X As Integer = X1 + 1 To I - 1
@@ -271,7 +271,7 @@ Partial Public Class Multi41
             dateiname = ""
 
             Dim X1 As Integer = I - 1
-            Do While S(X1) <> "\"
+            Do While S(X1) <> IO.Path.DirectorySeparatorChar
                 X1 = X1 - 1
             Loop
             For X As Integer = X1 + 1 To I - 1
@@ -350,7 +350,7 @@ Partial Public Class Multi41
 
         dateiname = ""
         Dim X1 As Integer = I - 1
-        Do While S(X1) <> "\"
+        Do While S(X1) <> Path.DirectorySeparatorChar
             X1 = X1 - 1
         Loop
         For X As Integer = X1 + 1 To I - 1
