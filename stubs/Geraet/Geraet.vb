@@ -21,7 +21,8 @@ Public Class Geraet
     Private ReadOnly Typ As Integer
     ''' <summary>Serial number (4 characters) and last calibration (month, year: 4 digits).</summary>
     Private ReadOnly Kennung As String
-    Private ReadOnly Konfiguration(215) As Byte
+    ''' <summary>The stored configuration, as a device keeps it.</summary>
+    Public ReadOnly Konfiguration(215) As Byte
     Private Listener As TcpListener
     Private ReadOnly Beginn As Date = Now
     Private Zuletzt As Date = Now

@@ -74,9 +74,36 @@ Friend Module Oberflaeche
         Return Fenster.Multi41
     End Function
 
-    ''' <summary>The control of that name in the window of the device type chosen.</summary>
+    ''' <summary>
+    ''' Starts a device stand-in of that type with its factory configuration on a free port, and
+    ''' points the program and the open window at it.
+    ''' </summary>
+    Public Function Geraet_Starten(Typname As String, Optional Kennung As String = "12340625") As Geraet.Geraet
+        Dim Stellvertreter As New Geraet.Geraet(Typname, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Typname & ".mkg"), Kennung)
+        D2XX_Unit_NET.Port = Stellvertreter.Starten(0)
+        Feld("TextBox_Hostname").Text = "127.0.0.1"
+        Return Stellvertreter
+    End Function
+
+    ''' <summary>Every setting of the open window: lists, numbers and radio buttons by name.</summary>
+    Public Function Einstellungen() As Dictionary(Of String, String)
+        Dim Werte As New Dictionary(Of String, String)
+        Sammeln(Hauptfenster(), Werte)
+        Return Werte
+    End Function
+
+    Private Sub Sammeln(Behaelter As Control, Werte As Dictionary(Of String, String))
+        For Each c As Control In Behaelter.Controls
+            If TypeOf c Is ComboBox Then Werte(c.Name) = CType(c, ComboBox).SelectedIndex
+            If TypeOf c Is NumericUpDown Then Werte(c.Name) = CType(c, NumericUpDown).Value
+            If TypeOf c Is RadioButton Then Werte(c.Name) = CType(c, RadioButton).Checked
+            Sammeln(c, Werte)
+        Next
+    End Sub
+
+    ''' <summary>The control or menu item of that name in the window of the device type chosen.</summary>
     Public Function Feld(Name As String) As Object
-        Return Hauptfenster().Controls.Find(Name, True).Single()
+        Return Hauptfenster().GetType().GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Hauptfenster())
     End Function
 
 End Module
