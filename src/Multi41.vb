@@ -491,4 +491,13 @@ Partial Public Class Multi41
         NumericUpDown_SpgL3.Value = NumericUpDown_Primärspg.Value
     End Sub
 
+    ' The quantity chosen for outputs 1-4 goes to Aus1-Aus4. A list that the language switch has
+    ' emptied (no selection) leaves its variable to the switch.
+    Private Sub ComboBox_Aus_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Aus1.SelectedIndexChanged, ComboBox_Aus2.SelectedIndexChanged, ComboBox_Aus3.SelectedIndexChanged, ComboBox_Aus4.SelectedIndexChanged
+        If ComboBox_Aus1.SelectedIndex >= 0 Then Aus1 = ComboBox_Aus1.SelectedItem
+        If ComboBox_Aus2.SelectedIndex >= 0 Then Aus2 = ComboBox_Aus2.SelectedItem
+        If ComboBox_Aus3.SelectedIndex >= 0 Then Aus3 = ComboBox_Aus3.SelectedItem
+        If ComboBox_Aus4.SelectedIndex >= 0 Then Aus4 = ComboBox_Aus4.SelectedItem
+    End Sub
+
 End Class
