@@ -110,15 +110,16 @@ End Module
 
 ''' <summary>
 ''' Answers the modal dialogs the program opens while it lives: a message box with the button
-''' Antwort, a file dialog with the file name Datei (Nothing: Cancel), any other dialog by closing
-''' it. Keeps the texts of the message boxes and the names of the other dialogs.
+''' Antwort (or its first, where it has no such button), a file dialog with the file name Datei
+''' (Nothing: Cancel), any other dialog by closing it. Keeps the texts of the message boxes and the
+''' titles or names of the other dialogs.
 ''' </summary>
 Friend Class Dialoge
     Implements IDisposable
 
     Public ReadOnly Meldungen As New List(Of String)
-    Public Antwort As String = "OK"
-    Public Datei As String
+    Private ReadOnly Antwort As String
+    Private ReadOnly Datei As String
     Private ReadOnly Uhr As New Windows.Forms.Timer With {.Interval = 100}
 
     Public Sub New(Optional Antwort As String = "OK", Optional Datei As String = Nothing)
@@ -135,12 +136,14 @@ Friend Class Dialoge
             Select Case Dialog.GetType().Name
                 Case "MessageBoxForm"
                     Meldungen.Add(CStr(Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)))
-                    Knoepfe.First(Function(b) b.Text = Antwort).PerformClick()
+                    Dim Knopf As Button = If(Knoepfe.FirstOrDefault(Function(b) b.Text = Antwort), Knoepfe(0))
+                    Knopf.PerformClick()
                 Case "DialogForm"
+                    Meldungen.Add(Dialog.Text)
                     If Datei Is Nothing Then
                         Knoepfe.First(Function(b) b.Text = "Cancel").PerformClick()
                     Else
-                        Dialog.Controls.OfType(Of ComboBox)().First().Text = Datei
+                        Dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Datei
                         Knoepfe.First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                     End If
                 Case Else
