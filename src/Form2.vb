@@ -81,7 +81,7 @@ Public Class Form2
                 Inhalt = ""
             End If
             If Inhalt <> "" Then
-                Felder.Add(New KeyValuePair(Of Point, String)(Ort, Inhalt.Replace(vbCr, "").Replace(vbLf, " ")))
+                Felder.Add(New KeyValuePair(Of Point, String)(Ort, String.Join(" ", Inhalt.Split({vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries))))
             End If
         Next
     End Sub
