@@ -53,20 +53,17 @@ Public Class DruckansichtTests
     Public Sub Senden_aus_der_Druckansicht_erreicht_das_Geraet()
         Ausfuehren(Sub()
                        Starten(2)
-                       Dim Stellvertreter = Geraet_Starten("E4")
-                       Try
-                           Feld("NumericUpDown_KVARH").Value = 17
-                           Feld("ButtonKonfig_Senden").PerformClick()
-                           Assert.True(Fenster.Form2.Visible)
-                           Using Antworten As New Dialoge()
-                               Fenster.Form2.Button2.PerformClick()
-                               Assert.Empty(Antworten.Meldungen)
-                           End Using
-                           Assert.Equal(D2XX_Unit_NET.Konfig_Daten.Take(204), Stellvertreter.Konfiguration.Take(204))
-                           Assert.Equal(66, Stellvertreter.Konfiguration(0))
-                       Finally
-                           Stellvertreter.Beenden()
-                       End Try
+                       Mit_Geraet("E4", Sub(Stellvertreter)
+                                            Feld("NumericUpDown_KVARH").Value = 17
+                                            Feld("ButtonKonfig_Senden").PerformClick()
+                                            Assert.True(Fenster.Form2.Visible)
+                                            Using Antworten As New Dialoge()
+                                                Fenster.Form2.Button2.PerformClick()
+                                                Assert.Empty(Antworten.Meldungen)
+                                            End Using
+                                            Assert.Equal(D2XX_Unit_NET.Konfig_Daten.Take(204), Stellvertreter.Konfiguration.Take(204))
+                                            Assert.Equal(66, Stellvertreter.Konfiguration(0))
+                                        End Sub)
                    End Sub)
     End Sub
 

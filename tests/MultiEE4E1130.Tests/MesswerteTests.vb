@@ -1,5 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 Imports Multi_E_E4_E11_3_0
@@ -25,33 +23,30 @@ Public Class MesswerteTests
         Dim Datei = Path.Combine(Path.GetTempPath(), "MultiEE4E1130-" & Guid.NewGuid().ToString("N") & ".txt")
         Ausfuehren(Sub()
                        Starten(1)
-                       Dim Stellvertreter = Geraet_Starten("E11")
-                       Try
-                           Feld("MesswerteToolStripMenuItem").PerformClick()
-                           Fenster.Form4.Button2.PerformClick()
-                           Dim Erste = Anzeigen()(0).Text
-                           Assert.InRange(Double.Parse(Erste, Globalization.CultureInfo.InvariantCulture), 3, 7)
-                           Assert.Equal("1234", Anzeigen()(35).Text)
-                           Assert.Equal("1", Anzeigen()(36).Text)
-                           Warten(2.5)
-                           Fenster.Form4.Button1.PerformClick()
-                           Dim Anzahl = CInt(Anzeigen()(36).Text)
-                           Assert.InRange(Anzahl, 2, 4)
-                           Assert.NotEqual(Erste, Anzeigen()(0).Text)
-                           Warten(1.5)
-                           Assert.Equal(Anzahl.ToString(), Anzeigen()(36).Text)
-                           Using New Dialoge(Datei:=Datei)
-                               Fenster.Form4.Button4.PerformClick()
-                           End Using
-                           Dim Zeilen = File.ReadAllLines(Datei)
-                           Assert.Equal(Anzahl, Zeilen.Length)
-                           Assert.Equal(37, Zeilen(0).Split(";"c).Length)
-                           Assert.Equal(Anzahl.ToString(), Anzeigen()(37).Text)
-                           Fenster.Form4.Button3.PerformClick()
-                           Assert.False(Fenster.Form4.Visible)
-                       Finally
-                           Stellvertreter.Beenden()
-                       End Try
+                       Mit_Geraet("E11", Sub(Stellvertreter)
+                                             Feld("MesswerteToolStripMenuItem").PerformClick()
+                                             Fenster.Form4.Button2.PerformClick()
+                                             Dim Erste = Anzeigen()(0).Text
+                                             Assert.InRange(Double.Parse(Erste, Globalization.CultureInfo.InvariantCulture), 3, 7)
+                                             Assert.Equal("1234", Anzeigen()(35).Text)
+                                             Assert.Equal("1", Anzeigen()(36).Text)
+                                             Warten(2.5)
+                                             Fenster.Form4.Button1.PerformClick()
+                                             Dim Anzahl = CInt(Anzeigen()(36).Text)
+                                             Assert.InRange(Anzahl, 2, 4)
+                                             Assert.NotEqual(Erste, Anzeigen()(0).Text)
+                                             Warten(1.5)
+                                             Assert.Equal(Anzahl.ToString(), Anzeigen()(36).Text)
+                                             Using New Dialoge(Datei:=Datei)
+                                                 Fenster.Form4.Button4.PerformClick()
+                                             End Using
+                                             Dim Zeilen = File.ReadAllLines(Datei)
+                                             Assert.Equal(Anzahl, Zeilen.Length)
+                                             Assert.Equal(37, Zeilen(0).Split(";"c).Length)
+                                             Assert.Equal(Anzahl.ToString(), Anzeigen()(37).Text)
+                                             Fenster.Form4.Button3.PerformClick()
+                                             Assert.False(Fenster.Form4.Visible)
+                                         End Sub)
                    End Sub)
     End Sub
 
@@ -59,10 +54,7 @@ Public Class MesswerteTests
     Public Sub Ohne_Geraet_eine_Meldung_und_keine_Messung()
         Ausfuehren(Sub()
                        Starten(2)
-                       Dim Frei As New TcpListener(IPAddress.Loopback, 0)
-                       Frei.Start()
-                       D2XX_Unit_NET.Port = CType(Frei.LocalEndpoint, IPEndPoint).Port
-                       Frei.Stop()
+                       Ohne_Geraet()
                        Feld("TextBox_Hostname").Text = "127.0.0.1"
                        Feld("MesswerteToolStripMenuItem").PerformClick()
                        Using Antworten As New Dialoge()

@@ -1,4 +1,6 @@
 Imports System.Collections.Concurrent
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 Imports Multi_E_E4_E11_3_0
@@ -75,15 +77,27 @@ Friend Module Oberflaeche
     End Function
 
     ''' <summary>
-    ''' Starts a device stand-in of that type with its factory configuration on a free port, and
-    ''' points the program and the open window at it.
+    ''' Runs Aktion with a device stand-in of that type, started with its factory configuration on a
+    ''' free port that the program and the open window point at, and ends the stand-in then.
     ''' </summary>
-    Public Function Geraet_Starten(Typname As String, Optional Kennung As String = "12340625") As Geraet.Geraet
+    Public Sub Mit_Geraet(Typname As String, Aktion As Action(Of Geraet.Geraet), Optional Kennung As String = "12340625")
         Dim Stellvertreter As New Geraet.Geraet(Typname, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Typname & ".mkg"), Kennung)
         D2XX_Unit_NET.Port = Stellvertreter.Starten(0)
         Feld("TextBox_Hostname").Text = "127.0.0.1"
-        Return Stellvertreter
-    End Function
+        Try
+            Aktion(Stellvertreter)
+        Finally
+            Stellvertreter.Beenden()
+        End Try
+    End Sub
+
+    ''' <summary>Points the program at a port of this machine where no device listens.</summary>
+    Public Sub Ohne_Geraet()
+        Dim Frei As New TcpListener(IPAddress.Loopback, 0)
+        Frei.Start()
+        D2XX_Unit_NET.Port = CType(Frei.LocalEndpoint, IPEndPoint).Port
+        Frei.Stop()
+    End Sub
 
     ''' <summary>Every setting of the open window: lists, numbers and radio buttons by name.</summary>
     Public Function Einstellungen() As Dictionary(Of String, String)
