@@ -52,7 +52,12 @@ Public Class Geraet
         Try
             Do
                 Using Client As TcpClient = Listener.AcceptTcpClient()
-                    Bedienen(Client.GetStream())
+                    Client.ReceiveTimeout = 5000
+                    Try
+                        Bedienen(Client.GetStream())
+                    Catch ex As IOException
+                        ' the client went away or sent nothing; serve the next one
+                    End Try
                 End Using
             Loop
         Catch ex As SocketException
