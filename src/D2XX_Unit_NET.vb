@@ -12,7 +12,7 @@ Module D2XX_Unit_NET
     '''   1..198   66 settings of 3 bytes each, in the order of Einstellungen: sign (1 = negative),
     '''            then the amount high byte first. A list stores its SelectedIndex, a radio button
     '''            1 when checked, a NumericUpDown its Value times 10 ^ DecimalPlaces (cos phi 0.85
-    '''            gives 85). A setting the window does not have stays 0.
+    '''            gives 85). Bytes of a setting the window does not have are left as they are.
     '''   199..203 Ausgang1_1, Ausgang2_2, Ausgang3_3, Ausgang4_4, Ausgang8_11_Eins_Zwei_4
     '''   204..211 serial number (4 ASCII characters), last calibration month and year (2 + 2
     '''            ASCII digits), written by the device
