@@ -9,7 +9,6 @@ Partial Class Form2
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
-        Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog()
         Me.SuspendLayout()
         'ListBox1
         Me.ListBox1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
@@ -36,8 +35,6 @@ Partial Class Form2
         Me.Button3.Location = New System.Drawing.Point(540, 420)
         Me.Button3.Size = New System.Drawing.Size(150, 30)
         Me.Button3.Text = "Schliessen"
-        'PrintPreviewDialog1
-        Me.PrintPreviewDialog1.Document = Me.PrintDocument1
         'Form2
         Me.ClientSize = New System.Drawing.Size(700, 460)
         Me.Controls.Add(Me.ListBox1)
@@ -55,5 +52,4 @@ Partial Class Form2
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
-    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
 End Class

@@ -86,9 +86,9 @@ Public Class Form2
         Next
     End Sub
 
-    ' Drucken
+    ' Drucken: prints the list on the default printer.
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.Print()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(sender As Object, e As Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint

@@ -30,22 +30,30 @@ Public Class DruckansichtTests
     End Sub
 
     <Fact>
-    Public Sub Drucken_zeigt_die_Liste_in_der_Vorschau()
+    Public Sub Drucken_druckt_jede_Zeile_auf_so_vielen_Seiten_wie_noetig()
         Ausfuehren(Sub()
                        Starten(1)
                        Feld("DruckenToolStripMenuItem1").PerformClick()
-                       Dim Seiten As Integer
+                       Dim Liste = Fenster.Form2.ListBox1.Items
+                       For Each Zeile As String In Liste.Cast(Of String)().ToArray()
+                           Liste.Add(Zeile)
+                       Next
+                       ' Counts the pages and the lines that fit on each, as Form2 lays them out.
+                       Dim Seiten, Platz As Integer
                        Dim Weitere As Boolean
-                       AddHandler Fenster.Form2.PrintDocument1.PrintPage, Sub(s, e)
-                                                                              Seiten += 1
-                                                                              Weitere = e.HasMorePages
-                                                                          End Sub
+                       AddHandler Fenster.Form2.PrintDocument1.PrintPage,
+                           Sub(s, e)
+                               Seiten += 1
+                               Platz += CInt(Math.Floor(e.MarginBounds.Height / Fenster.Form2.ListBox1.Font.GetHeight(e.Graphics)))
+                               Weitere = e.HasMorePages
+                           End Sub
                        Using Antworten As New Dialoge()
                            Fenster.Form2.Button1.PerformClick()
-                           Assert.Equal({"PrintPreviewDialog"}, Antworten.Meldungen)
+                           Assert.Empty(Antworten.Meldungen)
                        End Using
-                       Assert.True(Seiten > 0)
+                       Assert.True(Seiten > 1)
                        Assert.False(Weitere)
+                       Assert.InRange(Liste.Count, Platz - Platz \ Seiten + 1, Platz)
                    End Sub)
     End Sub
 
