@@ -33,6 +33,7 @@ Public Class HilfeTests
         ' The viewers run side by side, so their names come in any order.
         Assert.Equal({"Exx-Software-deutsch.pdf", "Exx-Software-english.pdf", Modell & "_Anschluss_deutsch.pdf", Modell & "_Connection_englisch.pdf", Modell & "deutsch.pdf", Modell & "englisch.pdf"}, Namen.OrderBy(Function(n) n, StringComparer.Ordinal))
         Assert.All(Namen, Sub(n) Assert.True(File.Exists(n), n))
+        Directory.Delete(Ordner, True)
     End Sub
 
     <Fact>
