@@ -18,7 +18,8 @@ Public Class HilfeTests
         Dim Namen As String() = {}
         Ausfuehren(Sub()
                        Starten(Typ)
-                       For Each Sprache In {"deutsch", "engl"}
+                       ' First in German, then after the switch to English.
+                       For Durchgang = 1 To 2
                            For Each Punkt In {"InhaltToolStripMenuItem", "IndexToolStripMenuItem", "SuchenToolStripMenuItem"}
                                Feld(Punkt).PerformClick()
                            Next
