@@ -342,8 +342,8 @@ Partial Public Class Form1
         TextBox_LetzteKal.Text = str.Substring(4, 2) + ".20" + str.Substring(6, 2)
         year += str.Substring(6, 2)
         ' CInt throws if the two year characters are not digits.
-        year = CStr(CInt(year) + 2) 'nächstes Kalibrierjahr letztes + 2 Jahre
-        TextBox_NächstKal.Text = str.Substring(4, 2) + ".20" + year
+        year = CStr(2000 + CInt(year) + 2) 'nächstes Kalibrierjahr letztes + 2 Jahre
+        TextBox_NächstKal.Text = str.Substring(4, 2) + "." + year
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0
     End Sub

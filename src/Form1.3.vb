@@ -112,8 +112,8 @@ Partial Public Class Form1
         ' year characters are not digits.
         TextBox_LetzteKal.Text = Geraetedaten.Substring(4, 2) & ".20" & Geraetedaten.Substring(6, 2)
         Kalibrier_Data &= Geraetedaten.Substring(6, 2)
-        Kalibrier_Data = CStr(CInt(Kalibrier_Data) + 2)
-        TextBox_NächstKal.Text = Geraetedaten.Substring(4, 2) & ".20" & Kalibrier_Data
+        Kalibrier_Data = CStr(2000 + CInt(Kalibrier_Data) + 2)
+        TextBox_NächstKal.Text = Geraetedaten.Substring(4, 2) & "." & Kalibrier_Data
 
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0

@@ -13,11 +13,11 @@ Partial Public Class Form1
         If deu_eng = 0 Then
             answer = MsgBox("Note, any data not saved will be lost!" & vbLf &
                             "Do you want to close the program?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or
-                            MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2)
+                            MsgBoxStyle.DefaultButton2)
         Else
             answer = MsgBox("Achtung! Nicht gespeicherte Daten gehen verloren!" & vbLf &
                             "     Wollen Sie das Programm beenden?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or
-                            MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2)
+                            MsgBoxStyle.DefaultButton2)
         End If
 
         ' Cancelling keeps the window open.
@@ -159,6 +159,8 @@ Partial Public Class Form1
         ' The marker is cleared before the dialog opens, so a cancelled open leaves it at 0.
         Konfig_Daten(0) = 0
         Verzeichnis = Directory.GetCurrentDirectory()
+        ' A cancelled dialog gives the loaded file's name back, so Speichern still writes to it.
+        Dim bisherige_Datei As String = OpenFileDialog1.FileName
         OpenFileDialog1.FileName = ""
 
         If deu_eng Then
@@ -213,7 +215,8 @@ Partial Public Class Form1
                 dateiname = text_reader.Substring(0, i)
 
                 dateiname = Strings.Left(text_reader, i)
-                TextBox1.Text = dateiname
+                ' Without the padding and line break that Speichern writes before the serial.
+                TextBox1.Text = dateiname.TrimEnd()
 
                 dateiname = ""
                 ' The split assumes a serial number of exactly four characters. A longer or
@@ -240,6 +243,8 @@ Partial Public Class Form1
                 dateiname += OpenFileDialog1.FileName.Chars(j)
             Next
             Text = "Multi-E11-MU Tool - " + dateiname
+        Else
+            OpenFileDialog1.FileName = bisherige_Datei
         End If
     End Sub
 
@@ -301,9 +306,8 @@ Partial Public Class Form1
             dateiname = OpenFileDialog1.FileName.Substring(0, i)
 
             dateiname += "txt"
-            ' Unlike the Save As paths, no four spaces are written before the line break. Open
-            ' relies only on the final four characters.
-            My.Computer.FileSystem.WriteAllText(dateiname, TextBox1.Text & vbCrLf, False)
+            ' As on the Save As paths, four spaces are written before the line break.
+            My.Computer.FileSystem.WriteAllText(dateiname, TextBox1.Text & "    " & vbCrLf, False)
             My.Computer.FileSystem.WriteAllText(dateiname, TextBox_Seriennr.Text, True)
             laenger = Len(OpenFileDialog1.FileName)
             i = laenger - 1

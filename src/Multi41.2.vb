@@ -43,13 +43,17 @@ Partial Public Class Multi41
             ' SpannungL2, Aus3 = SpannungL3, with output 1 at start 0, end 500. The first two
             ' blocks set outputs 2 and 3 to 0 and 500, and every later copy moves 0 and 500 again,
             ' so all three end at 0 and 500.
+            Kopieren_aktiv = True
+            For Quelle As Integer = 0 To 3
+                Polarität_angleichen(Quelle)
+            Next
             If D2XX_Unit_NET.Aus1 = D2XX_Unit_NET.SpannungL1 Then
                 ' The ElseIf chain stops at the first matching target. If two outputs carry the
                 ' same target phase, only the first one in the chain is set by this block.
                 If D2XX_Unit_NET.Aus2 = D2XX_Unit_NET.SpannungL2 Then
                     ' Assigning NumericUpDown.Value outside the target's Minimum..Maximum throws
-                    ' ArgumentOutOfRangeException, so each output that may receive a copy has to
-                    ' accept the source's start and end values.
+                    ' ArgumentOutOfRangeException. Polarität_angleichen above has given each output
+                    ' that may receive a copy the polarity of its source, so it accepts the values.
                     NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA8.Value
                     NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA8.Value
                 ElseIf D2XX_Unit_NET.Aus3 = D2XX_Unit_NET.SpannungL2 Then
@@ -374,6 +378,7 @@ Partial Public Class Multi41
                     NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA11.Value
                 End If
             End If
+            Kopieren_aktiv = False
         End If
     End Sub
 

@@ -243,11 +243,11 @@ Partial Public Class Multi41
 
         strDay += Cal_Day.Substring(6, 2)
 
-        ' The next calibration is two years on, so year "23" becomes 25 and shows as 05.2025. CInt
+        ' The next calibration is two years on, so year "23" becomes 2025 and shows as 05.2025. CInt
         ' throws if the two year characters are not digits.
-        strDay = CStr(CInt(strDay) + 2)                                                                              'Bei Neustart generell nächstes  Kalibrierdatum aktuelles Jahr+2
+        strDay = CStr(2000 + CInt(strDay) + 2)                                                                              'Bei Neustart generell nächstes  Kalibrierdatum aktuelles Jahr+2
 
-        TextBox_NächstKal.Text = Cal_Day.Substring(4, 2) + "." + "20" + strDay
+        TextBox_NächstKal.Text = Cal_Day.Substring(4, 2) + "." + strDay
 
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0

@@ -124,10 +124,10 @@ Partial Public Class Multi41
         TextBox_LetzteKal.Text = nummer.Substring(4, 2) + ".20" + nummer.Substring(6, 2)
 
         weitereKalibrierung += nummer.Substring(6, 2)
-        ' The two year characters plus 2. CInt throws InvalidCastException if they are not
-        ' numeric.
-        weitereKalibrierung = CInt(weitereKalibrierung) + 2      'weiter 2 Jahre gültig
-        TextBox_NächstKal.Text = nummer.Substring(4, 2) + ".20" + weitereKalibrierung
+        ' The year 20xx from the two year characters, plus 2. CInt throws InvalidCastException if
+        ' they are not numeric.
+        weitereKalibrierung = 2000 + CInt(weitereKalibrierung) + 2      'weiter 2 Jahre gültig
+        TextBox_NächstKal.Text = nummer.Substring(4, 2) + "." + weitereKalibrierung
 
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0
@@ -179,6 +179,30 @@ Partial Public Class Multi41
         End If
     End Sub
 
+    ''' <summary>
+    ''' True while a handler copies start and end to the linked outputs. Their own handlers then
+    ''' copy nothing back.
+    ''' </summary>
+    Private Kopieren_aktiv As Boolean
+
+    ''' <summary>
+    ''' Gives every output that carries the voltage of another phase the polarity of output Quelle
+    ''' (0 to 3 for A8 to A11), if Quelle carries a voltage, so that it admits Quelle's start value.
+    ''' </summary>
+    Private Sub Polarität_angleichen(Quelle As Integer)
+        Dim Aus() As String = {Aus1, Aus2, Aus3, Aus4}
+        Dim Spannungen() As String = {SpannungL1, SpannungL2, SpannungL3}
+        Dim Eins() As RadioButton = {RadioButton_A8_eins, RadioButton_A9_eins, RadioButton_A10_eins, RadioButton_A11_eins}
+        Dim Zwei() As RadioButton = {RadioButton_A8_zwei, RadioButton_A9_zwei, RadioButton_A10_zwei, RadioButton_A11_zwei}
+        If Array.IndexOf(Spannungen, Aus(Quelle)) < 0 Then Exit Sub
+        For Ziel As Integer = 0 To 3
+            If Array.IndexOf(Spannungen, Aus(Ziel)) >= 0 AndAlso Aus(Ziel) <> Aus(Quelle) Then
+                Eins(Ziel).Checked = Eins(Quelle).Checked
+                Zwei(Ziel).Checked = Zwei(Quelle).Checked
+            End If
+        Next
+    End Sub
+
     Private Sub NumericUpDown_AnMAA8_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown_AnMAA8.ValueChanged
         'Anfangs-Spannung in Textbox anzeigen
         TextBox_AnVoltA8.Text = NumericUpDown_AnMAA8.Value / 2
@@ -194,15 +218,19 @@ Partial Public Class Multi41
         End If
 
         ' Linked outputs are not updated in this mode.
-        If RadioButton_L_N.Checked = True Then Exit Sub       'L nach allen folgenden ausgeben
+        If RadioButton_L_N.Checked = True OrElse Kopieren_aktiv Then Exit Sub       'L nach allen folgenden ausgeben
+        Kopieren_aktiv = True
+        Polarität_angleichen(0)
 
         ' Copies start and end to the first later output whose Aus value forms the listed pair
         ' with Aus1. Within each block the ElseIf chain copies to only one output. Aus1 can match
         ' at most two of the six blocks, so at most two outputs receive the values.
         If Aus1 = SpannungL1 AndAlso Aus2 = SpannungL2 Then
             ' The target's current range, set by its own radio button, must admit the copied
-            ' value. NumericUpDown.Value throws ArgumentOutOfRangeException otherwise. Setting it
-            ' also fires the target's own ValueChanged handler.
+            ' value. NumericUpDown.Value throws ArgumentOutOfRangeException otherwise, so
+            ' Polarität_angleichen has given the target A8's polarity. Setting it also fires the
+            ' target's own ValueChanged handler, which copies nothing back while Kopieren_aktiv
+            ' is set.
             NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA8.Value
             NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA8.Value
         ElseIf Aus1 = SpannungL1 AndAlso Aus3 = SpannungL2 Then
@@ -269,6 +297,7 @@ Partial Public Class Multi41
             NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA8.Value
             NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA8.Value
         End If
+        Kopieren_aktiv = False
 
     End Sub
 
@@ -276,7 +305,9 @@ Partial Public Class Multi41
         'End-Spannung in Textbox anzeigen
         TextBox_EndVoltA8.Text = NumericUpDown_EndMAA8.Value / 2
 
-        If RadioButton_L_N.Checked = True Then Exit Sub    'L nach allen folgenden ausgeben
+        If RadioButton_L_N.Checked = True OrElse Kopieren_aktiv Then Exit Sub    'L nach allen folgenden ausgeben
+        Kopieren_aktiv = True
+        Polarität_angleichen(0)
 
         ' Same pairing and copy order as the start handler, copying both start and end. Both
         ' handlers must be changed together, or linked outputs will differ depending on which
@@ -339,15 +370,18 @@ Partial Public Class Multi41
         If Aus1 = SpannungL3 AndAlso Aus2 = SpannungL2 Then
             NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA8.Value
             NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA8.Value
+            Kopieren_aktiv = False
             Exit Sub
         ElseIf Aus1 = SpannungL3 AndAlso Aus3 = SpannungL2 Then
             NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA8.Value
             NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA8.Value
+            Kopieren_aktiv = False
             Exit Sub
         ElseIf Aus1 = SpannungL3 AndAlso Aus4 = SpannungL2 Then
             NumericUpDown_AnMAA11.Value = NumericUpDown_AnMAA8.Value
             NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA8.Value
         End If
+        Kopieren_aktiv = False
 
     End Sub
 

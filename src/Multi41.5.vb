@@ -21,7 +21,9 @@ Partial Public Class Multi41
         End If
 
         ' In line-to-neutral mode nothing is copied.
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False AndAlso Not Kopieren_aktiv Then
+            Kopieren_aktiv = True
+            Polarität_angleichen(1)
             ' The six blocks cover every ordered pair of distinct phases. Aus2 can equal only one
             ' phase, so at most two blocks apply, one for each other phase. Outputs on A9's own
             ' phase are never changed. If Aus2 matches none of the three, nothing is copied.
@@ -33,12 +35,13 @@ Partial Public Class Multi41
                     ' The start is copied before the end. A partner's start handler can raise its
                     ' end Minimum, as the A10 handler below does, and the end copy that follows
                     ' sets the final value. Each value must lie within the partner's Minimum and
-                    ' Maximum, otherwise NumericUpDown throws ArgumentOutOfRangeException.
+                    ' Maximum, otherwise NumericUpDown throws ArgumentOutOfRangeException. The
+                    ' partner has A9's polarity from Polarität_angleichen, so they do.
                     NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
                     NumericUpDown_EndMAA8.Value = NumericUpDown_EndMAA9.Value
                 ElseIf Aus3 = SpannungL2 Then
-                    ' Setting A10 runs its ValueChanged handler, which may copy A10's values back
-                    ' into A9 before the next line reads NumericUpDown_EndMAA9.
+                    ' Setting A10 runs its ValueChanged handler, which copies nothing back into A9
+                    ' while Kopieren_aktiv is set.
                     NumericUpDown_AnMAA10.Value = NumericUpDown_AnMAA9.Value
                     NumericUpDown_EndMAA10.Value = NumericUpDown_EndMAA9.Value
                 ElseIf Aus4 = SpannungL2 Then
@@ -111,6 +114,7 @@ Partial Public Class Multi41
                     NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
                 End If
             End If
+            Kopieren_aktiv = False
         End If
     End Sub
 
@@ -123,7 +127,9 @@ Partial Public Class Multi41
         TextBox_EndVoltA9.Text = NumericUpDown_EndMAA9.Value / 2
         ' The pairing and test order here repeat the start handler, so a change to the rule has to
         ' be made in both.
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False AndAlso Not Kopieren_aktiv Then
+            Kopieren_aktiv = True
+            Polarität_angleichen(1)
             If Aus2 = SpannungL1 Then
                 If Aus1 = SpannungL2 Then
                     NumericUpDown_AnMAA8.Value = NumericUpDown_AnMAA9.Value
@@ -201,6 +207,7 @@ Partial Public Class Multi41
                     NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA9.Value
                 End If
             End If
+            Kopieren_aktiv = False
         End If
     End Sub
     '/////////////////////////10-10//////////////////////////////
@@ -218,7 +225,9 @@ Partial Public Class Multi41
         End If
 
         ' As for A9, line-to-neutral mode turns off all copying from A10.
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False AndAlso Not Kopieren_aktiv Then
+            Kopieren_aktiv = True
+            Polarität_angleichen(2)
             ' Aus3 equals at most one phase, so at most two of the six blocks apply, updating at
             ' most one output on each other phase.
             If Aus3 = SpannungL1 Then
@@ -298,6 +307,7 @@ Partial Public Class Multi41
                     NumericUpDown_EndMAA11.Value = NumericUpDown_EndMAA10.Value
                 End If
             End If
+            Kopieren_aktiv = False
         End If
     End Sub
 

@@ -14,7 +14,9 @@ Partial Public Class Multi41
         ' with the current culture's decimal separator.
         TextBox_EndVoltA10.Text = NumericUpDown_EndMAA10.Value / 2
         '************************************* MAA9 & 10 Überkreuz zu A Spann
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False AndAlso Not Kopieren_aktiv Then
+            Kopieren_aktiv = True
+            Polarität_angleichen(2)
             ' The copy runs only when L-N mode is off. Within each If chain the first match wins.
             ' So if two outputs share the second phase, only the earlier one in the order Aus2,
             ' Aus1, Aus4 is updated. The L2 block and the L3 block are separate Ifs, so one change
@@ -22,11 +24,11 @@ Partial Public Class Multi41
             If Aus3 = SpannungL1 Then
                 If Aus2 = SpannungL2 Then
                     ' Start is copied before end. Each assignment raises the target's ValueChanged
-                    ' before the next line runs, and that handler can copy values back into A10.
-                    ' For A11 this also raises EndMAA11.Minimum to the new start plus one before
-                    ' the end is written. Assigning a value the target already holds raises
-                    ' nothing, which ends the round trip. A value outside the target's Minimum and
-                    ' Maximum throws ArgumentOutOfRangeException.
+                    ' before the next line runs, but that handler copies nothing back into A10
+                    ' while Kopieren_aktiv is set. For A11 this also raises EndMAA11.Minimum to the
+                    ' new start plus one before the end is written. A value outside the target's
+                    ' Minimum and Maximum would throw ArgumentOutOfRangeException, so
+                    ' Polarität_angleichen has given the target A10's polarity.
                     NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA10.Value
                     NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA10.Value
                 ElseIf Aus1 = SpannungL2 Then
@@ -103,6 +105,7 @@ Partial Public Class Multi41
                 End If
             End If
 
+            Kopieren_aktiv = False
         End If
 
     End Sub
@@ -126,7 +129,9 @@ Partial Public Class Multi41
             NumericUpDown_EndMAA11.Minimum = 1
         End If
         '*************************** MAA 11
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False AndAlso Not Kopieren_aktiv Then
+            Kopieren_aktiv = True
+            Polarität_angleichen(3)
             ' Aus4 is compared for A11, and Aus2, Aus3 and Aus1 for A9, A10 and A8, with the first
             ' match in that order winning. Outside L-N mode only.
             If Aus4 = SpannungL1 Then
@@ -211,6 +216,7 @@ Partial Public Class Multi41
 
             End If
 
+            Kopieren_aktiv = False
         End If
 
 
@@ -224,13 +230,16 @@ Partial Public Class Multi41
         ' Half the current, as for A10. For example, 12 mA shows 6.
         TextBox_EndVoltA11.Text = NumericUpDown_EndMAA11.Value / 2
         '*************************************
-        If RadioButton_L_N.Checked = False Then
+        If RadioButton_L_N.Checked = False AndAlso Not Kopieren_aktiv Then
+            Kopieren_aktiv = True
+            Polarität_angleichen(3)
             ' These are the same six phase pairings, in the same order, as in the start handler.
             ' Keep the two handlers in step when either one changes.
             If Aus4 = SpannungL1 Then
                 If Aus2 = SpannungL2 Then
                     ' Writing AnMAA9 or the other partner's start first can raise that output's
-                    ' own handler. That handler may write back into A11 before the end line runs.
+                    ' own handler. That handler writes nothing back into A11 while Kopieren_aktiv
+                    ' is set.
                     NumericUpDown_AnMAA9.Value = NumericUpDown_AnMAA11.Value
                     NumericUpDown_EndMAA9.Value = NumericUpDown_EndMAA11.Value
                 ElseIf Aus3 = SpannungL2 Then
@@ -308,6 +317,7 @@ Partial Public Class Multi41
                 End If
 
             End If
+            Kopieren_aktiv = False
         End If
 
     End Sub

@@ -57,13 +57,13 @@ Partial Public Class Multi41
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If deu_eng = False Then
-            If MsgBox("Note, any data not saved will be lost!" & vbLf & "Do you want to close the program?", (MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical + MsgBoxStyle.Question)) = MsgBoxResult.No Then
+            If MsgBox("Note, any data not saved will be lost!" & vbLf & "Do you want to close the program?", (MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical)) = MsgBoxResult.No Then
                 e.Cancel = True
             Else
                 End
             End If
         Else
-            If MsgBox("Achtung! Nicht gespeicherte Daten gehen verloren!" & vbLf & "     Wollen Sie das Programm beenden?", (MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical + MsgBoxStyle.Question)) = MsgBoxResult.No Then
+            If MsgBox("Achtung! Nicht gespeicherte Daten gehen verloren!" & vbLf & "     Wollen Sie das Programm beenden?", (MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical)) = MsgBoxResult.No Then
                 e.Cancel = True
             Else
                 End
@@ -201,6 +201,8 @@ Partial Public Class Multi41
         Konfig_Daten(0) = 0
         Dim path As String
         path = System.IO.Directory.GetCurrentDirectory()
+        ' A cancelled dialog gives the loaded file's name back, so Save still writes to it.
+        Dim bisherige_Datei As String = OpenFileDialog1.FileName
         OpenFileDialog1.FileName = ""
         If deu_eng = True Then
             OpenFileDialog1.Filter = "Konfigurationsdatei (*.mkg)|*.mkg"
@@ -243,12 +245,12 @@ Partial Public Class Multi41
 
                 Dim test As Integer = Len(AS1)
 
-                ' Everything before the last four characters is the description, including the
+                ' Everything before the last four characters is the description, less the
                 ' padding and line break written by Save.
                 dateiname = AS1.Substring(0, test - 4)
                 dateiname = Microsoft.VisualBasic.Left(AS1, test - 4)
 
-                TextBox1.Text = dateiname
+                TextBox1.Text = dateiname.TrimEnd()
                 dateiname = ""
                 dateiname = AS1.Substring(AS1.Length - 4, 4)
 
@@ -284,6 +286,8 @@ Partial Public Class Multi41
             Else
                 Me.Text = "Multi-E-MU Tool - " + dateiname
             End If
+        Else
+            OpenFileDialog1.FileName = bisherige_Datei
         End If
     End Sub
 
@@ -340,8 +344,12 @@ Partial Public Class Multi41
 
             dateiname = dateiname + "txt"
 
-            My.Computer.FileSystem.WriteAllText(dateiname, TextBox1.Text + vbCrLf, False)
-            My.Computer.FileSystem.WriteAllText(dateiname, TextBox_Seriennr.Text, True)
+            My.Computer.FileSystem.WriteAllText(dateiname, TextBox1.Text + "    " & vbCrLf, False)
+            If TextBox_Seriennr.Text = "" Then
+                My.Computer.FileSystem.WriteAllText(dateiname, "0000", True)
+            Else
+                My.Computer.FileSystem.WriteAllText(dateiname, TextBox_Seriennr.Text, True)
+            End If
 
             S = OpenFileDialog1.FileName
 

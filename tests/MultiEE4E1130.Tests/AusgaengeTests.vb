@@ -34,4 +34,65 @@ Public Class AusgaengeTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Der_gekoppelte_Ausgang_uebernimmt_die_Polaritaet()
+        Ausfuehren(Sub()
+                       Starten(2)
+                       Feld("ComboBox_Aus1").SelectedIndex = 3
+                       Feld("ComboBox_Aus2").SelectedIndex = 4
+                       Feld("RadioButton_A9_zwei").Checked = True
+                       Feld("NumericUpDown_AnMAA8").Value = 2
+                       Feld("RadioButton_L_L").Checked = True
+                       Assert.True(Feld("RadioButton_A9_eins").Checked)
+                       Assert.Equal(2D, Feld("NumericUpDown_AnMAA9").Value)
+
+                       Feld("NumericUpDown_AnMAA9").Value = 0
+                       Feld("RadioButton_A9_zwei").Checked = True
+                       Feld("NumericUpDown_AnMAA8").Value = 1
+                       Assert.True(Feld("RadioButton_A9_eins").Checked)
+                       Assert.Equal(1D, Feld("NumericUpDown_AnMAA9").Value)
+                   End Sub)
+    End Sub
+
+    ''' <summary>The partner's own handler must not write its old values back into the output changed.</summary>
+    <Fact>
+    Public Sub Die_Kopie_bringt_keinen_alten_Wert_des_Partners_zurueck()
+        Ausfuehren(Sub()
+                       Starten(2)
+                       Feld("ComboBox_Aus2").SelectedIndex = 1
+                       Feld("RadioButton_L_L").Checked = True
+                       Werte_setzen(9, 1, 10) : Werte_setzen(10, 2, 15)
+                       Feld("ComboBox_Aus2").SelectedIndex = 3
+                       Feld("ComboBox_Aus3").SelectedIndex = 4
+                       Feld("NumericUpDown_AnMAA9").Value = 3
+                       Assert.Equal({3D, 10D, 3D, 10D}, Werte(9, 10))
+
+                       Feld("ComboBox_Aus2").SelectedIndex = 1
+                       Werte_setzen(10, 1, 10) : Werte_setzen(11, 2, 15)
+                       Feld("ComboBox_Aus3").SelectedIndex = 3
+                       Feld("ComboBox_Aus4").SelectedIndex = 4
+                       Feld("NumericUpDown_EndMAA10").Value = 12
+                       Assert.Equal({1D, 12D, 1D, 12D}, Werte(10, 11))
+
+                       Feld("RadioButton_L_N").Checked = True
+                       Feld("ComboBox_Aus1").SelectedIndex = 3
+                       Feld("ComboBox_Aus2").SelectedIndex = 4
+                       Feld("ComboBox_Aus3").SelectedIndex = 0
+                       Feld("ComboBox_Aus4").SelectedIndex = 0
+                       Werte_setzen(8, 1, 10) : Werte_setzen(9, 2, 15)
+                       Feld("RadioButton_L_L").Checked = True
+                       Assert.Equal({1D, 10D, 1D, 10D}, Werte(8, 9))
+                   End Sub)
+    End Sub
+
+    Private Sub Werte_setzen(Ausgang As Integer, Anfang As Decimal, Ende As Decimal)
+        Feld("NumericUpDown_EndMAA" & Ausgang).Value = Ende
+        Feld("NumericUpDown_AnMAA" & Ausgang).Value = Anfang
+    End Sub
+
+    Private Function Werte(Ausgang1 As Integer, Ausgang2 As Integer) As Decimal()
+        Return {Feld("NumericUpDown_AnMAA" & Ausgang1).Value, Feld("NumericUpDown_EndMAA" & Ausgang1).Value,
+                Feld("NumericUpDown_AnMAA" & Ausgang2).Value, Feld("NumericUpDown_EndMAA" & Ausgang2).Value}
+    End Function
+
 End Class

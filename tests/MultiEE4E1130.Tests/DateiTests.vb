@@ -48,8 +48,19 @@ Public Class DateiTests
                        End Using
                        Assert.Equal(Gespeichert, Einstellungen())
                        Assert.Equal(2, Feld("ComboBox_EinhVA").SelectedIndex)
-                       Assert.Equal("Anlage 7" & vbCrLf, Feld("TextBox1").Text)
+                       Assert.Equal("Anlage 7", Feld("TextBox1").Text)
                        Assert.Equal("4711", Feld("TextBox_Seriennr").Text)
+                       Using Antworten As New Dialoge()
+                           Feld("ÖffnenToolStripMenuItem1").PerformClick()
+                           Feld("TextBox_Seriennr").Text = ""
+                           Feld("SpeichernToolStripMenuItem1").PerformClick()
+                           Assert.Equal({"Open"}, Antworten.Meldungen)
+                       End Using
+                       Using New Dialoge(Datei:=Path.Combine(Pfad, "x.mkg"))
+                           Feld("ÖffnenToolStripMenuItem1").PerformClick()
+                       End Using
+                       Assert.Equal("Anlage 7", Feld("TextBox1").Text)
+                       If Typ > 1 Then Assert.Equal("0000", Feld("TextBox_Seriennr").Text)
                    End Sub)
     End Sub
 
