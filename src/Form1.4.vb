@@ -32,12 +32,12 @@ Partial Public Class Form1
         ' return unchanged.
         Dim Temp_Wert0, Temp_Wert1, Temp_Wert2, Temp_Wert3, Temp_Wert4, Temp_Wert5, Temp_Wert6, Temp_Wert7 As Integer
 
-        ' Spg.-wandler Primär und Sekundär part 4
+        ' Spg.-wandler Primär und Sekundär
         Temp_Wert0 = NumericUpDown_Primärspg.Value
         Temp_Wert1 = NumericUpDown_SpgL1.Value
         Temp_Wert2 = NumericUpDown_SpgL2.Value
         Temp_Wert3 = NumericUpDown_SpgL3.Value
-        ' Stromwandler Primär und Sekundär part 4
+        ' Stromwandler Primär und Sekundär
         Temp_Wert4 = NumericUpDown_Primärstrom.Value
         Temp_Wert5 = NumericUpDown_StromL1.Value
         Temp_Wert6 = NumericUpDown_StromL2.Value
@@ -49,21 +49,21 @@ Partial Public Class Form1
         Temp_Wahl_g2 = ComboBox_G2.SelectedIndex
         Temp_Wahl_g1min = ComboBox_G1Min.SelectedIndex
         Temp_Wahl_g2min = ComboBox_G2Min.SelectedIndex
-        ' Netzart-Auswahl part 4
+        ' Netzart-Auswahl
         Temp_Wahl_Netz_Auswahl = ComboBox_Netzart_Auswahl.SelectedIndex
         Temp_Wahl_Eingangsstrom = ComboBox_Eingangsstrom.SelectedIndex
         Temp_Wahl_Eingangsspg = ComboBox_Eingangsspg.SelectedIndex
         Temp_Wahl_StromL1 = ComboBox_StromL1.SelectedIndex
         Temp_Wahl_StromL2 = ComboBox_StromL2.SelectedIndex
         Temp_Wahl_StromL3 = ComboBox_StromL3.SelectedIndex
-        ' Einheiten Auswahl part 4
+        ' Einheiten Auswahl
         Temp_Wahl_Einh_WRkl = ComboBox_EinhW.SelectedIndex
         Temp_Wahl_Einh_BLeistung = ComboBox_EinhVAR.SelectedIndex
         Temp_Wahl_Einh_SchLeistung = ComboBox_EinhVA.SelectedIndex
 
-        '' Triphasen-Netz, Sternpunkt verfügbar   part 4
+        '' Triphasen-Netz, Sternpunkt verfügbar
         Temp_Werte1 = RadioButton_L_N.Checked
-        ' Triphasen-Netz, kein Sternpunkt verfügbar part 4
+        ' Triphasen-Netz, kein Sternpunkt verfügbar
         Temp_Werte2 = RadioButton_L_L.Checked
 
         ' deu_eng True means German is showing, so this branch switches to English and clears the
@@ -168,7 +168,7 @@ Partial Public Class Form1
                   "of the current and voltage transformer used (e. g. current transformer 100/5 A => Kn = 20," & Environment.NewLine &
                   "set weighting 1000 impulses / 20 = 50 impulses/kWh/kvarh)."
 
-            '' Reiter 0 Auswahl der Parameter part 4
+            '' Reiter 0 Auswahl der Parameter
             ComboBox_Netzart_Auswahl.BeginUpdate()
             ' The four network types must keep this order in both languages, because the restore
             ' works by index and not by text.
@@ -597,7 +597,7 @@ Partial Public Class Form1
 
         End If
 
-        '' Grenzwert-Ausgänge herstellen nach dem Umschalten der Sprache part 4
+        '' Grenzwert-Ausgänge herstellen nach dem Umschalten der Sprache
         ComboBox_G1.SelectedIndex = Temp_Wahl_g1
         ' Each selection is restored only after its list has been refilled in the new language.
         ' Setting SelectedIndex raises SelectedIndexChanged, so any handler on these boxes runs
@@ -606,7 +606,7 @@ Partial Public Class Form1
         ComboBox_G1Min.SelectedIndex = Temp_Wahl_g1min
         ComboBox_G2Min.SelectedIndex = Temp_Wahl_g2min
 
-        '' Netzart-Auswahl herstellen nach dem Umschalten der Sprache part 4 
+        '' Netzart-Auswahl herstellen nach dem Umschalten der Sprache
         ComboBox_Netzart_Auswahl.SelectedIndex = Temp_Wahl_Netz_Auswahl
         ' The saved index is only valid if the refilled list has at least that many entries. Each
         ' of these lists holds four entries in both languages.
@@ -618,12 +618,12 @@ Partial Public Class Form1
         ComboBox_StromL2.SelectedIndex = Temp_Wahl_StromL2
         ComboBox_StromL3.SelectedIndex = Temp_Wahl_StromL3
 
-        ' Einheiten Auswahl herstellen nach dem Umschalten der Sprache part 4
+        ' Einheiten Auswahl herstellen nach dem Umschalten der Sprache
         ComboBox_EinhW.SelectedIndex = Temp_Wahl_Einh_WRkl
         ComboBox_EinhVAR.SelectedIndex = Temp_Wahl_Einh_BLeistung
         ComboBox_EinhVA.SelectedIndex = Temp_Wahl_Einh_SchLeistung
 
-        '' Spg.-wandler Primär und Sekundär herstellen nach dem Umschalten der Sprache part 4
+        '' Spg.-wandler Primär und Sekundär herstellen nach dem Umschalten der Sprache
         NumericUpDown_Primärspg.Value = Temp_Wert0
         ' The numeric fields are written back after all combo boxes. Any value a combo box change
         ' handler puts into them is therefore replaced by the value saved at the start. Each value
@@ -632,7 +632,7 @@ Partial Public Class Form1
         NumericUpDown_SpgL1.Value = Temp_Wert1
         NumericUpDown_SpgL2.Value = Temp_Wert2
         NumericUpDown_SpgL3.Value = Temp_Wert3
-        '' Stromwandler Primär und Sekundär herstellen nach dem Umschalten der Sprache part 4
+        '' Stromwandler Primär und Sekundär herstellen nach dem Umschalten der Sprache
         NumericUpDown_Primärstrom.Value = Temp_Wert4
         ' Current values follow the same rule: they are restored last, so they win over anything
         ' changed during the combo box restore.
@@ -640,9 +640,9 @@ Partial Public Class Form1
         NumericUpDown_StromL2.Value = Temp_Wert6
         NumericUpDown_StromL3.Value = Temp_Wert7
 
-        '' Triphasen-Netz, Sternpunkt verfügbar   part 4
+        '' Triphasen-Netz, Sternpunkt verfügbar
         RadioButton_L_N.Checked = Temp_Werte1
-        ' Triphasen-Netz, kein Sternpunkt verfügbar part 4
+        ' Triphasen-Netz, kein Sternpunkt verfügbar
         RadioButton_L_L.Checked = Temp_Werte2
 
         ' This runs after every selection and value is back in place, so the settings view reset
