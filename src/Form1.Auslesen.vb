@@ -1,4 +1,3 @@
-Imports Multi_E_E4_E11_3_0.D2XX_Unit_NET
 Imports System.Threading
 
 Partial Public Class Form1
@@ -12,7 +11,7 @@ Partial Public Class Form1
 
         Dim Befehl_Kopf() As Byte = {&H21}
         Dim Error_Kennung As Integer
-        Dim Datenlaenge As Integer
+        Dim Geraete_Pruefsumme As Integer
         Dim Pruefsumme As UShort = 0
         Dim Kalibrier_Data As String = ""
 
@@ -44,12 +43,12 @@ Partial Public Class Form1
             End If
         Next
 
-        Doppelbyte(Konfig_Daten(212), Konfig_Daten(213), Datenlaenge)
+        Doppelbyte(Konfig_Daten(212), Konfig_Daten(213), Geraete_Pruefsumme)
 
         ' A stored value one or two above the sum marks another device type. These checks must
         ' come before the inequality test, or that device would be reported as a transmission
         ' error.
-        If Datenlaenge = Pruefsumme + 1 Then
+        If Geraete_Pruefsumme = Pruefsumme + 1 Then
             If deu_eng = True Then
                 MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
             Else
@@ -59,7 +58,7 @@ Partial Public Class Form1
             ProgressBar1.Value = 0
             Exit Sub
         End If
-        If Datenlaenge = Pruefsumme + 2 Then
+        If Geraete_Pruefsumme = Pruefsumme + 2 Then
             If deu_eng = True Then
                 MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
             Else
@@ -69,7 +68,7 @@ Partial Public Class Form1
             ProgressBar1.Value = 0
             Exit Sub
         End If
-        If Datenlaenge <> Pruefsumme Then
+        If Geraete_Pruefsumme <> Pruefsumme Then
             If deu_eng = True Then
                 MsgBox("Fehler bei der Datenübertragung! Bitte versuchen Sie es noch einmal.", MsgBoxStyle.Information)
             Else
@@ -84,16 +83,7 @@ Partial Public Class Form1
 
         ' Bytes 204 to 211 hold the serial number (4 characters), then the month (2) and the year
         ' (2).
-        Dim puffer(8) As Byte
-        puffer(0) = Konfig_Daten(204)
-        puffer(1) = Konfig_Daten(205)
-        puffer(2) = Konfig_Daten(206)
-        puffer(3) = Konfig_Daten(207)
-        puffer(4) = Konfig_Daten(208)
-        puffer(5) = Konfig_Daten(209)
-        puffer(6) = Konfig_Daten(210)
-        puffer(7) = Konfig_Daten(211)
-        Dim Geraetedaten As String = System.Text.Encoding.ASCII.GetString(puffer, 0, 8)
+        Dim Geraetedaten As String = System.Text.Encoding.ASCII.GetString(Konfig_Daten, 204, 8)
 
         TextBox_Seriennr.Text = Geraetedaten.Substring(0, 4)
 

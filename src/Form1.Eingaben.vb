@@ -244,18 +244,17 @@ Partial Public Class Form1
 
     Private Sub Konfig_Lesen_Click(sender As Object, e As EventArgs) Handles ButtonKonfig_Lesen.Click
         Dim data() As Byte = {33}
-        Dim TestTotal, Summe As Integer
+        Dim TestTotal, Fehler As Integer
         Dim index As Integer
         Dim check As UShort = 0
         Dim year As String = ""
         TextBox_Seriennr.Clear()
         TextBox_LetzteKal.Clear()
         TextBox_NächstKal.Clear()
-        Dim temp_arr() As Byte
-        Summe = 0
+        Fehler = 0
         check = 0
-        TCP_Connect(data, Konfig_Daten, Summe)
-        If Summe > 0 Then Exit Sub
+        TCP_Connect(data, Konfig_Daten, Fehler)
+        If Fehler > 0 Then Exit Sub
         ProgressBar1.Visible = True
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = Konfig_Daten.Length
@@ -264,7 +263,7 @@ Partial Public Class Form1
         ' Only bytes 0 to 211 are summed, because bytes 212 and 213 hold the sum itself. At most
         ' 212 × 255 = 54060, so the UShort cannot overflow here.
         For index = 0 To 211
-            check += CUShort(Konfig_Daten(index))
+            check += Konfig_Daten(index)
 
             ' The guard keeps Value from passing Maximum, which would throw. The 15 ms pause per
             ' byte blocks the UI thread for about 3.2 s (212 × 15 ms).
@@ -314,19 +313,9 @@ Partial Public Class Form1
         ' and Ausgang2_2 sees the values it leaves.
         Datei_Lesen()
         '....Seriennummer verarbeiten
-        ReDim temp_arr(8)
         ' Bytes 204 to 211 hold eight ASCII characters: four for the serial number, two for the
-        ' month, two for the year. temp_arr has nine elements, but only the first eight are
-        ' decoded.
-        temp_arr(0) = Konfig_Daten(204) 'Byte umkopieren für Stringkonversion
-        temp_arr(1) = Konfig_Daten(205)
-        temp_arr(2) = Konfig_Daten(206)
-        temp_arr(3) = Konfig_Daten(207)
-        temp_arr(4) = Konfig_Daten(208)
-        temp_arr(5) = Konfig_Daten(209)
-        temp_arr(6) = Konfig_Daten(210)
-        temp_arr(7) = Konfig_Daten(211)
-        Dim str = System.Text.Encoding.ASCII.GetString(temp_arr, 0, 8) 'Konversion
+        ' month, two for the year.
+        Dim str = System.Text.Encoding.ASCII.GetString(Konfig_Daten, 204, 8) 'Konversion
         TextBox_Seriennr.Text = str.Substring(0, 4)
         If TextBox_Seriennr.Text = "0001" Or TextBox_Seriennr.Text = "0002" Or TextBox_Seriennr.Text = "0003" Then
             ' Defaults are filled only when both outputs are still 0, so nonzero assignments are
@@ -510,7 +499,7 @@ Fehler:
     Private Sub KonfigSendenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles KonfigSendenToolStripMenuItem.Click
 
         Dim TestTotal As Integer
-        Dim dataSend_return As Integer
+        Dim Fehler As Integer
         Dim retry As Integer
         Dim check As UShort = 0
         Dim Read_Data(256) As Byte
@@ -530,7 +519,7 @@ Neustart:
 #Region "Gerät konfigurieren"
 
         Konfig_Daten(0) = 66 'Buchstabe Konfiguration aufzeichnen
-        dataSend_return = 0
+        Fehler = 0
         ' The serial field and bytes 212 to 215 are zeroed before sending. The local sum is taken
         ' after this, so these zeros are part of it.
         Konfig_Daten(204) = 0 '0byte
@@ -546,8 +535,8 @@ Neustart:
         Konfig_Daten(214) = 0
         Konfig_Daten(215) = 0
 
-        TCP_Connect(Konfig_Daten, Read_Data, dataSend_return)
-        If dataSend_return > 0 Then Exit Sub
+        TCP_Connect(Konfig_Daten, Read_Data, Fehler)
+        If Fehler > 0 Then Exit Sub
         ProgressBar1.Visible = True
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = Konfig_Daten.Length
@@ -557,7 +546,7 @@ Neustart:
         ' all of Konfig_Daten, including command byte 66.
         Doppelbyte(Read_Data(0), Read_Data(1), TestTotal)
         For Index = 0 To Konfig_Daten.Length - 1
-            check += CUShort(Konfig_Daten(Index))
+            check += Konfig_Daten(Index)
             If ProgressBar1.Value < ProgressBar1.Maximum Then
                 ProgressBar1.Value += 1
                 Threading.Thread.Sleep(15)

@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.IO.Ports
-Imports System.Net.Sockets
-
-
 Partial Public Class Form1
     Inherits Form
 
@@ -21,27 +16,27 @@ Partial Public Class Form1
         Dim Temp_Wahl_StromL1 As Integer
         Dim Temp_Wahl_StromL2 As Integer
         Dim Temp_Wahl_StromL3 As Integer
-        Dim Temp_Wahl_Einh_WRkl As Integer
+        Dim Temp_Wahl_Einh_WLeistung As Integer
         Dim Temp_Wahl_Einh_BLeistung As Integer
         Dim Temp_Wahl_Einh_SchLeistung As Integer
-        Dim Temp_Werte1 As Boolean
-        Dim Temp_Werte2 As Boolean
+        Dim Temp_Wahl_L_N As Boolean
+        Dim Temp_Wahl_L_L As Boolean
         ' NumericUpDown.Value is a Decimal, and these Integer variables take it by implicit
         ' conversion. That conversion rounds to the nearest whole number, with halves going to the
         ' even neighbour. So 230.5 comes back as 230 and 231.5 as 232. Only whole-number values
         ' return unchanged.
-        Dim Temp_Wert0, Temp_Wert1, Temp_Wert2, Temp_Wert3, Temp_Wert4, Temp_Wert5, Temp_Wert6, Temp_Wert7 As Integer
+        Dim Temp_Wert_Primärspg, Temp_Wert_SpgL1, Temp_Wert_SpgL2, Temp_Wert_SpgL3, Temp_Wert_Primärstrom, Temp_Wert_StromL1, Temp_Wert_StromL2, Temp_Wert_StromL3 As Integer
 
         ' Spg.-wandler Primär und Sekundär
-        Temp_Wert0 = NumericUpDown_Primärspg.Value
-        Temp_Wert1 = NumericUpDown_SpgL1.Value
-        Temp_Wert2 = NumericUpDown_SpgL2.Value
-        Temp_Wert3 = NumericUpDown_SpgL3.Value
+        Temp_Wert_Primärspg = NumericUpDown_Primärspg.Value
+        Temp_Wert_SpgL1 = NumericUpDown_SpgL1.Value
+        Temp_Wert_SpgL2 = NumericUpDown_SpgL2.Value
+        Temp_Wert_SpgL3 = NumericUpDown_SpgL3.Value
         ' Stromwandler Primär und Sekundär
-        Temp_Wert4 = NumericUpDown_Primärstrom.Value
-        Temp_Wert5 = NumericUpDown_StromL1.Value
-        Temp_Wert6 = NumericUpDown_StromL2.Value
-        Temp_Wert7 = NumericUpDown_StromL3.Value
+        Temp_Wert_Primärstrom = NumericUpDown_Primärstrom.Value
+        Temp_Wert_StromL1 = NumericUpDown_StromL1.Value
+        Temp_Wert_StromL2 = NumericUpDown_StromL2.Value
+        Temp_Wert_StromL3 = NumericUpDown_StromL3.Value
         ' Grenzwert-Ausgänge
         Temp_Wahl_g1 = ComboBox_G1.SelectedIndex
         ' SelectedIndex is -1 when nothing is chosen, and writing -1 back later restores "no
@@ -57,14 +52,14 @@ Partial Public Class Form1
         Temp_Wahl_StromL2 = ComboBox_StromL2.SelectedIndex
         Temp_Wahl_StromL3 = ComboBox_StromL3.SelectedIndex
         ' Einheiten Auswahl
-        Temp_Wahl_Einh_WRkl = ComboBox_EinhW.SelectedIndex
+        Temp_Wahl_Einh_WLeistung = ComboBox_EinhW.SelectedIndex
         Temp_Wahl_Einh_BLeistung = ComboBox_EinhVAR.SelectedIndex
         Temp_Wahl_Einh_SchLeistung = ComboBox_EinhVA.SelectedIndex
 
         '' Triphasen-Netz, Sternpunkt verfügbar
-        Temp_Werte1 = RadioButton_L_N.Checked
+        Temp_Wahl_L_N = RadioButton_L_N.Checked
         ' Triphasen-Netz, kein Sternpunkt verfügbar
-        Temp_Werte2 = RadioButton_L_L.Checked
+        Temp_Wahl_L_L = RadioButton_L_L.Checked
 
         ' deu_eng True means German is showing, so this branch switches to English and clears the
         ' flag. The Else branch does the reverse and sets it again.
@@ -619,31 +614,31 @@ Partial Public Class Form1
         ComboBox_StromL3.SelectedIndex = Temp_Wahl_StromL3
 
         ' Einheiten Auswahl herstellen nach dem Umschalten der Sprache
-        ComboBox_EinhW.SelectedIndex = Temp_Wahl_Einh_WRkl
+        ComboBox_EinhW.SelectedIndex = Temp_Wahl_Einh_WLeistung
         ComboBox_EinhVAR.SelectedIndex = Temp_Wahl_Einh_BLeistung
         ComboBox_EinhVA.SelectedIndex = Temp_Wahl_Einh_SchLeistung
 
         '' Spg.-wandler Primär und Sekundär herstellen nach dem Umschalten der Sprache
-        NumericUpDown_Primärspg.Value = Temp_Wert0
+        NumericUpDown_Primärspg.Value = Temp_Wert_Primärspg
         ' The numeric fields are written back after all combo boxes. Any value a combo box change
         ' handler puts into them is therefore replaced by the value saved at the start. Each value
         ' must still lie between the control's Minimum and Maximum at this point, or setting Value
         ' throws ArgumentOutOfRangeException.
-        NumericUpDown_SpgL1.Value = Temp_Wert1
-        NumericUpDown_SpgL2.Value = Temp_Wert2
-        NumericUpDown_SpgL3.Value = Temp_Wert3
+        NumericUpDown_SpgL1.Value = Temp_Wert_SpgL1
+        NumericUpDown_SpgL2.Value = Temp_Wert_SpgL2
+        NumericUpDown_SpgL3.Value = Temp_Wert_SpgL3
         '' Stromwandler Primär und Sekundär herstellen nach dem Umschalten der Sprache
-        NumericUpDown_Primärstrom.Value = Temp_Wert4
+        NumericUpDown_Primärstrom.Value = Temp_Wert_Primärstrom
         ' Current values follow the same rule: they are restored last, so they win over anything
         ' changed during the combo box restore.
-        NumericUpDown_StromL1.Value = Temp_Wert5
-        NumericUpDown_StromL2.Value = Temp_Wert6
-        NumericUpDown_StromL3.Value = Temp_Wert7
+        NumericUpDown_StromL1.Value = Temp_Wert_StromL1
+        NumericUpDown_StromL2.Value = Temp_Wert_StromL2
+        NumericUpDown_StromL3.Value = Temp_Wert_StromL3
 
         '' Triphasen-Netz, Sternpunkt verfügbar
-        RadioButton_L_N.Checked = Temp_Werte1
+        RadioButton_L_N.Checked = Temp_Wahl_L_N
         ' Triphasen-Netz, kein Sternpunkt verfügbar
-        RadioButton_L_L.Checked = Temp_Werte2
+        RadioButton_L_L.Checked = Temp_Wahl_L_L
 
         ' This runs after every selection and value is back in place, so the settings view reset
         ' sees the restored state. PerformClick raises Click only when Form2.Button4 can be

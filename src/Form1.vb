@@ -9,8 +9,7 @@ Partial Public Class Form1
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Dim answer As MsgBoxResult
-        ' deu_eng = 0 shows the English text here. Elsewhere a non-zero deu_eng selects German.
-        If deu_eng = 0 Then
+        If Not deu_eng Then
             answer = MsgBox("Note, any data not saved will be lost!" & vbLf &
                             "Do you want to close the program?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or
                             MsgBoxStyle.DefaultButton2)
@@ -35,8 +34,8 @@ Partial Public Class Form1
         ComboBox_G2.SelectedIndex = 0
         ComboBox_G1Min.SelectedIndex = 0
         ComboBox_G2Min.SelectedIndex = 0
-        NumericUpDown_G1.Visible = 0
-        NumericUpDown_G2.Visible = 0
+        NumericUpDown_G1.Visible = False
+        NumericUpDown_G2.Visible = False
 
         ComboBox_Netzart_Auswahl.SelectedIndex = 1
         ' Index 0 sets the phase current minimum to 1, the maximum to 20 and the values to 2.
@@ -107,7 +106,7 @@ Partial Public Class Form1
         SaveFileDialog1.InitialDirectory = Verzeichnis
 
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim laenger As Long
+            Dim Laenge As Long
             Datei_Schreiben()
             ' Byte 0 is the file-type marker that Open checks for 238. It is set after
             ' Datei_Schreiben so that nothing written there overrides it.
@@ -115,13 +114,13 @@ Partial Public Class Form1
 
             My.Computer.FileSystem.WriteAllBytes(SaveFileDialog1.FileName, Konfig_Daten, False)
 
-            laenger = Len(SaveFileDialog1.FileName)
+            Laenge = Len(SaveFileDialog1.FileName)
 
             dateiname = ""
             Dim i As Integer
             ' Cuts off the three-letter extension and keeps the dot, so "C:\a\x.mkg" becomes
             ' "C:\a\x." and then "C:\a\x.txt". This assumes a three-character extension.
-            i = laenger - 3
+            i = Laenge - 3
             dateiname = SaveFileDialog1.FileName.Substring(0, i)
 
             dateiname += "txt"
@@ -135,15 +134,15 @@ Partial Public Class Form1
             ' OpenFileDialog1.FileName as the current file.
             OpenFileDialog1.FileName = SaveFileDialog1.FileName
 
-            laenger = Len(SaveFileDialog1.FileName)
+            Laenge = Len(SaveFileDialog1.FileName)
             dateiname = ""
-            i = laenger - 1
+            i = Laenge - 1
             ' Walks back to the last path separator so the title shows only the file name, for example
             ' "C:\a\x.mkg" gives "x.mkg". This relies on the dialog returning a full path.
             Do While SaveFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                 i -= 1
             Loop
-            For j = i + 1 To laenger - 1
+            For j = i + 1 To Laenge - 1
                 dateiname += SaveFileDialog1.FileName.Chars(j)
             Next
             Text = "Multi-E11-MU Tool - " + dateiname
@@ -154,7 +153,7 @@ Partial Public Class Form1
     '****************** Öffnen   *******************************
     Private Sub ÖffnenToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ÖffnenToolStripMenuItem1.Click
         Dim Verzeichnis As String
-        Dim text_reader As String
+        Dim Textinhalt As String
 
         ' The marker is cleared before the dialog opens, so a cancelled open leaves it at 0.
         Konfig_Daten(0) = 0
@@ -172,14 +171,14 @@ Partial Public Class Form1
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            Dim laenger As Long
+            Dim Laenge As Long
             Dim i As Integer
             Konfig_Daten = My.Computer.FileSystem.ReadAllBytes(OpenFileDialog1.FileName)
 
-            laenger = Len(OpenFileDialog1.FileName)
+            Laenge = Len(OpenFileDialog1.FileName)
 
             dateiname = ""
-            i = laenger - 3
+            i = Laenge - 3
             dateiname = OpenFileDialog1.FileName.Substring(0, i)
 
             dateiname += "txt"
@@ -201,27 +200,25 @@ Partial Public Class Form1
             ' description and serial number keep their current contents.
             If My.Computer.FileSystem.FileExists(dateiname) Then
 
-                text_reader = My.Computer.FileSystem.ReadAllText(dateiname)
+                Textinhalt = My.Computer.FileSystem.ReadAllText(dateiname)
 
                 dateiname = ""
 
                 ' Padding keeps both Substring lengths from going negative. A shorter text loads
                 ' as an empty description and a serial of four spaces.
-                If text_reader.Length < 4 Then
-                    text_reader = "    "
+                If Textinhalt.Length < 4 Then
+                    Textinhalt = "    "
                 End If
-                laenger = Len(text_reader)
-                i = laenger - 4
-                dateiname = text_reader.Substring(0, i)
-
-                dateiname = Strings.Left(text_reader, i)
+                Laenge = Len(Textinhalt)
+                i = Laenge - 4
+                dateiname = Strings.Left(Textinhalt, i)
                 ' Without the padding and line break that Speichern writes before the serial.
                 TextBox1.Text = dateiname.TrimEnd()
 
                 dateiname = ""
                 ' The split assumes a serial number of exactly four characters. A longer or
                 ' shorter one shifts characters between the two fields.
-                dateiname = text_reader.Substring(text_reader.Length - 4, 4)
+                dateiname = Textinhalt.Substring(Textinhalt.Length - 4, 4)
                 TextBox_Seriennr.Text = dateiname
             Else
                 If deu_eng Then
@@ -232,14 +229,14 @@ Partial Public Class Form1
             End If
 
             Datei_Lesen()
-            laenger = Len(OpenFileDialog1.FileName)
+            Laenge = Len(OpenFileDialog1.FileName)
             dateiname = ""
-            i = laenger - 1
+            i = Laenge - 1
             Do While OpenFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                 i -= 1
             Loop
 
-            For j = i + 1 To laenger - 1
+            For j = i + 1 To Laenge - 1
                 dateiname += OpenFileDialog1.FileName.Chars(j)
             Next
             Text = "Multi-E11-MU Tool - " + dateiname
@@ -251,7 +248,7 @@ Partial Public Class Form1
     '********* Speichern ******************************
     Private Sub SpeichernToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SpeichernToolStripMenuItem1.Click
         Dim Verzeichnis As String
-        Dim laenger As Long
+        Dim Laenge As Long
         Dim i As Integer
         Datei_Kennung = 0
         ' With no current file, Speichern behaves like Save As.
@@ -273,9 +270,9 @@ Partial Public Class Form1
 
                 My.Computer.FileSystem.WriteAllBytes(SaveFileDialog1.FileName, Konfig_Daten, False)
 
-                laenger = Len(SaveFileDialog1.FileName)
+                Laenge = Len(SaveFileDialog1.FileName)
                 dateiname = ""
-                i = laenger - 3
+                i = Laenge - 3
 
                 dateiname = SaveFileDialog1.FileName.Substring(0, i)
 
@@ -283,14 +280,14 @@ Partial Public Class Form1
                 My.Computer.FileSystem.WriteAllText(dateiname, TextBox1.Text & "    " & vbCrLf, False)
                 My.Computer.FileSystem.WriteAllText(dateiname, TextBox_Seriennr.Text, True)
 
-                laenger = Len(SaveFileDialog1.FileName)
-                i = laenger - 1
+                Laenge = Len(SaveFileDialog1.FileName)
+                i = Laenge - 1
                 dateiname = ""
                 Do While SaveFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                     i -= 1
                 Loop
 
-                For j = i + 1 To laenger - 1
+                For j = i + 1 To Laenge - 1
                     dateiname += SaveFileDialog1.FileName.Chars(j)
                 Next
                 Text = "Multi-E11-MU Tool - " + dateiname
@@ -300,23 +297,23 @@ Partial Public Class Form1
             Konfig_Daten(0) = 238
 
             My.Computer.FileSystem.WriteAllBytes(OpenFileDialog1.FileName, Konfig_Daten, False)
-            laenger = Len(OpenFileDialog1.FileName)
+            Laenge = Len(OpenFileDialog1.FileName)
             dateiname = ""
-            i = laenger - 3
+            i = Laenge - 3
             dateiname = OpenFileDialog1.FileName.Substring(0, i)
 
             dateiname += "txt"
             ' As on the Save As paths, four spaces are written before the line break.
             My.Computer.FileSystem.WriteAllText(dateiname, TextBox1.Text & "    " & vbCrLf, False)
             My.Computer.FileSystem.WriteAllText(dateiname, TextBox_Seriennr.Text, True)
-            laenger = Len(OpenFileDialog1.FileName)
-            i = laenger - 1
+            Laenge = Len(OpenFileDialog1.FileName)
+            i = Laenge - 1
             dateiname = ""
             Do While OpenFileDialog1.FileName.Chars(i) <> Path.DirectorySeparatorChar
                 i -= 1
             Loop
 
-            For j = i + 1 To laenger - 1
+            For j = i + 1 To Laenge - 1
                 dateiname += OpenFileDialog1.FileName.Chars(j)
             Next
             Text = "Multi-E11-MU Tool - " + dateiname
