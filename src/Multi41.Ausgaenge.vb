@@ -12,11 +12,11 @@ Partial Public Class Multi41
     ''' </summary>
     Private Sub KonfigurationAuslesenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KonfigurationAuslesenToolStripMenuItem.Click
 
-        Dim buffer As Byte() = New Byte(0) {33}    '"!"
-        Dim buffer_in As Integer
-        Dim Byte_length As Integer
-        Dim Zvars As UShort = 0
-        Dim Summe As Integer
+        Dim Befehl As Byte() = New Byte(0) {33}    '"!"
+        Dim Fehler As Integer
+        Dim Byte_Index As Integer
+        Dim Prüfsumme As UShort = 0
+        Dim Geräte_Prüfsumme As Integer
         Dim weitereKalibrierung As String = ""
 
         ' Cleared before the request, so a failed or rejected read leaves these fields empty
@@ -25,12 +25,12 @@ Partial Public Class Multi41
         TextBox_LetzteKal.Clear()
         TextBox_NächstKal.Clear()
 
-        buffer_in = 0
-        Zvars = 0
+        Fehler = 0
+        Prüfsumme = 0
 
-        D2XX_Unit_NET.TCP_Connect(buffer, D2XX_Unit_NET.Konfig_Daten, buffer_in)
-        ' Any positive value in buffer_in ends here, before the progress bar is shown.
-        If buffer_in > 0 Then Exit Sub
+        D2XX_Unit_NET.TCP_Connect(Befehl, D2XX_Unit_NET.Konfig_Daten, Fehler)
+        ' Any positive value in Fehler ends here, before the progress bar is shown.
+        If Fehler > 0 Then Exit Sub
         ProgressBar1.Visible = True
         ProgressBar1.Minimum = 0
         ' The bar's maximum is the array length, but only 212 steps are taken. The check below
@@ -38,26 +38,26 @@ Partial Public Class Multi41
         ProgressBar1.Maximum = D2XX_Unit_NET.Konfig_Daten.Length
         ProgressBar1.Value = 0
 
-        Byte_length = 0
+        Byte_Index = 0
         ' Sums bytes 0 to 211 (212 bytes). The largest possible sum is 212 * 255 = 54060, so the
         ' UShort cannot overflow. The 15 ms pause per byte blocks the UI thread for about 3.2 s in
         ' total.
         Do
             'Prüfsumme berechnen
-            Zvars += D2XX_Unit_NET.Konfig_Daten(Byte_length)
+            Prüfsumme += D2XX_Unit_NET.Konfig_Daten(Byte_Index)
             If ProgressBar1.Value < ProgressBar1.Maximum Then
                 ProgressBar1.Value += 1
                 Thread.Sleep(15)
             End If
-            Byte_length += 1
-        Loop Until Byte_length > 211
+            Byte_Index += 1
+        Loop Until Byte_Index > 211
         'Prüfsummenbytes auslesen
-        D2XX_Unit_NET.Doppelbyte(D2XX_Unit_NET.Konfig_Daten(212), D2XX_Unit_NET.Konfig_Daten(213), Summe)
+        D2XX_Unit_NET.Doppelbyte(D2XX_Unit_NET.Konfig_Daten(212), D2XX_Unit_NET.Konfig_Daten(213), Geräte_Prüfsumme)
         ' The stored checksum is the byte sum plus an offset set by device type: +1 for type 2, +2
         ' for type 3, +0 otherwise. If the checksum matches another type's offset, the connected
         ' device is of that other type, not a transmission error.
         If D2XX_Unit_NET.Gerätetyp = 2 Then
-            If Summe = Zvars Then
+            If Geräte_Prüfsumme = Prüfsumme Then
                 If D2XX_Unit_NET.deu_eng = True Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", vbInformation)
                 Else
@@ -66,7 +66,7 @@ Partial Public Class Multi41
                 ProgressBar1.Visible = False
                 ProgressBar1.Value = 0
                 Exit Sub
-            ElseIf Summe = (Zvars + 2) Then
+            ElseIf Geräte_Prüfsumme = (Prüfsumme + 2) Then
                 If D2XX_Unit_NET.deu_eng = True Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", vbInformation)
                 Else
@@ -77,9 +77,9 @@ Partial Public Class Multi41
                 Exit Sub
             End If
             ' Type 2 expects the byte sum + 1 in the comparison below.
-            Zvars += 1
+            Prüfsumme += 1
         ElseIf D2XX_Unit_NET.Gerätetyp = 3 Then
-            If Summe = Zvars Then
+            If Geräte_Prüfsumme = Prüfsumme Then
                 If D2XX_Unit_NET.deu_eng = True Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", vbInformation)
                 Else
@@ -88,7 +88,7 @@ Partial Public Class Multi41
                 ProgressBar1.Visible = False
                 ProgressBar1.Value = 0
                 Exit Sub
-            ElseIf Summe = (Zvars + 1) Then
+            ElseIf Geräte_Prüfsumme = (Prüfsumme + 1) Then
                 If D2XX_Unit_NET.deu_eng = True Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", vbInformation)
                 Else
@@ -99,11 +99,11 @@ Partial Public Class Multi41
                 Exit Sub
             End If
             ' Type 3 expects the byte sum + 2.
-            Zvars += 2
+            Prüfsumme += 2
         End If
         ' Any other mismatch counts as a transmission error. Types other than 2 and 3 are compared
         ' with the plain sum.
-        If Summe <> Zvars Then
+        If Geräte_Prüfsumme <> Prüfsumme Then
             If D2XX_Unit_NET.deu_eng = True Then
                 MsgBox("Fehler bei der Datenübertragung! Bitte versuchen Sie es noch einmal.", vbInformation)
             Else
@@ -116,18 +116,16 @@ Partial Public Class Multi41
 
         D2XX_Unit_NET.Datei_Lesen_4()
         ' Bytes 204 to 211 lie inside the checksummed range, so only verified bytes are shown.
-        ' Only the first 8 are decoded.
-        Dim seriennr As Byte() = New Byte(8) {Konfig_Daten(204), Konfig_Daten(205), Konfig_Daten(206), Konfig_Daten(207), Konfig_Daten(208), Konfig_Daten(209), Konfig_Daten(210), Konfig_Daten(211), 0}
-        Dim nummer As String = Encoding.ASCII.GetString(seriennr, 0, 8)
+        Dim Gerätedaten As String = Encoding.ASCII.GetString(Konfig_Daten, 204, 8)
         ' The 8 characters split as 4 for the serial number, 2 before ".20", and 2 after it.
-        TextBox_Seriennr.Text = nummer.Substring(0, 4)
-        TextBox_LetzteKal.Text = nummer.Substring(4, 2) + ".20" + nummer.Substring(6, 2)
+        TextBox_Seriennr.Text = Gerätedaten.Substring(0, 4)
+        TextBox_LetzteKal.Text = Gerätedaten.Substring(4, 2) + ".20" + Gerätedaten.Substring(6, 2)
 
-        weitereKalibrierung += nummer.Substring(6, 2)
+        weitereKalibrierung += Gerätedaten.Substring(6, 2)
         ' The year 20xx from the two year characters, plus 2. CInt throws InvalidCastException if
         ' they are not numeric.
         weitereKalibrierung = 2000 + CInt(weitereKalibrierung) + 2      'weiter 2 Jahre gültig
-        TextBox_NächstKal.Text = nummer.Substring(4, 2) + "." + weitereKalibrierung
+        TextBox_NächstKal.Text = Gerätedaten.Substring(4, 2) + "." + weitereKalibrierung
 
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0

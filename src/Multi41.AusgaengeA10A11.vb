@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 Partial Public Class Multi41
     Inherits System.Windows.Forms.Form
 

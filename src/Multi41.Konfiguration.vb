@@ -92,13 +92,13 @@ Partial Public Class Multi41
     Private Sub Konfig_Lesen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonKonfig_Lesen.Click
 
         ' This single byte is the whole request. The reply fills Konfig_Daten.
-        Dim aAF() As Byte = {33}
+        Dim aBefehl() As Byte = {33}
 
-        Dim iAnz As Integer
+        Dim iFehler As Integer
         Dim iIndex As Integer
-        Dim v As Integer
+        Dim iGerätePrüfsumme As Integer
         Dim iPrüfsumme As UShort = 0
-        Dim strDay As String = ""
+        Dim strJahr As String = ""
 
         TextBox_Seriennr.Clear()
         TextBox_LetzteKal.Clear()
@@ -106,14 +106,14 @@ Partial Public Class Multi41
 
         ' Konfigurationsdaten senden und empfangen
 
-        iAnz = 0
+        iFehler = 0
         iPrüfsumme = 0
 
-        TCP_Connect(aAF, Konfig_Daten, iAnz)            ' Gerät anlernen und Konfig_Daten() lesen
+        TCP_Connect(aBefehl, Konfig_Daten, iFehler)            ' Gerät anlernen und Konfig_Daten() lesen
 
-        ' iAnz > 0 signals a communication failure. The text boxes were cleared before the
+        ' iFehler > 0 signals a communication failure. The text boxes were cleared before the
         ' request, so they stay empty.
-        If iAnz > 0 Then Exit Sub
+        If iFehler > 0 Then Exit Sub
 
         ' Prüfsumme aus den Empfangsdatem errechnen
         ProgressBar1.Visible = True
@@ -124,7 +124,7 @@ Partial Public Class Multi41
         ' Only bytes 0..211 are summed because 212..213 hold the device's checksum. The largest
         ' possible sum is 212 × 255 = 54060, which still fits a UShort, so it cannot wrap.
         For iIndex = 0 To 211
-            iPrüfsumme = CType(iPrüfsumme + CType(Konfig_Daten(iIndex), UShort), UShort)
+            iPrüfsumme += Konfig_Daten(iIndex)
 
             ' Maximum is Konfig_Daten.Length but only 212 steps run. The guard keeps Value from
             ' passing Maximum, which would throw. At 15 ms per step the UI thread is held for
@@ -136,18 +136,12 @@ Partial Public Class Multi41
 
         Next
 
-        Dim x As Byte = Konfig_Daten(212)
-        Dim y As Byte = Konfig_Daten(213)
-        Dim z As UShort
-
-        Doppelbyte(x, y, z)
-
-        v = z
+        Doppelbyte(Konfig_Daten(212), Konfig_Daten(213), iGerätePrüfsumme)
 
         ' Prüfsumme überprüfen
         If Gerätetyp = 2 Then                    ' MU
 
-            If v = iPrüfsumme Then
+            If iGerätePrüfsumme = iPrüfsumme Then
                 If deu_eng Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                 Else
@@ -161,7 +155,7 @@ Partial Public Class Multi41
             ' The checksum offset encodes the device type: type 2 expects sum+1 and type 3 expects
             ' sum+2. A match on the plain sum or on the other offset means the other device type
             ' is connected, so reading stops before any field is filled.
-            If v = iPrüfsumme + 2 Then
+            If iGerätePrüfsumme = iPrüfsumme + 2 Then
                 If deu_eng Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                 Else
@@ -178,7 +172,7 @@ Partial Public Class Multi41
 
         ElseIf Gerätetyp = 3 Then               ' MUT
 
-            If v = iPrüfsumme Then
+            If iGerätePrüfsumme = iPrüfsumme Then
                 If deu_eng Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                 Else
@@ -190,7 +184,7 @@ Partial Public Class Multi41
             End If
 
             ' Mirror of the type-2 check: the plain sum or sum+1 points to another device type.
-            If v = iPrüfsumme + 1 Then
+            If iGerätePrüfsumme = iPrüfsumme + 1 Then
                 If deu_eng Then
                     MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                 Else
@@ -205,7 +199,7 @@ Partial Public Class Multi41
 
         End If
 
-        If v <> iPrüfsumme Then
+        If iGerätePrüfsumme <> iPrüfsumme Then
             If deu_eng Then
                 MsgBox("Fehler bei der Datenübertragung! Bitte versuchen Sie es noch einmal.", MsgBoxStyle.Information)
             Else
@@ -220,34 +214,23 @@ Partial Public Class Multi41
         ' This runs only after the checksum matched, so rejected data never reaches it.
         Datei_Lesen_4()
 
-        Dim Buffer_D(8) As Byte
-
-        Buffer_D(0) = Konfig_Daten(204)                      'chr14
-        Buffer_D(1) = Konfig_Daten(205)                      'chr15
-        Buffer_D(2) = Konfig_Daten(206)                      'chr16
-        Buffer_D(3) = Konfig_Daten(207)                      'chr17
-        Buffer_D(4) = Konfig_Daten(208)                      'chr18
-        Buffer_D(5) = Konfig_Daten(209)                      'chr19
-        Buffer_D(6) = Konfig_Daten(210)                      'chr20
-        Buffer_D(7) = Konfig_Daten(211)                      'chr21
-
         ' Bytes 204..211 are read as 8 ASCII characters: 4 for the serial number, 2 for the month
         ' and 2 for the year. ASCII decoding of 8 bytes always gives 8 characters, so the
         ' Substring calls stay in range.
-        Dim Cal_Day As String = System.Text.Encoding.ASCII.GetString(Buffer_D, 0, 8)
+        Dim strGerätedaten As String = System.Text.Encoding.ASCII.GetString(Konfig_Daten, 204, 8)
 
-        TextBox_Seriennr.Text = Cal_Day.Substring(0, 4)                           'Serien_Nr
+        TextBox_Seriennr.Text = strGerätedaten.Substring(0, 4)                           'Serien_Nr
 
         ' For example, "12340523" gives serial 1234 and last calibration 05.2023.
-        TextBox_LetzteKal.Text = Cal_Day.Substring(4, 2) + "." + "20" + Cal_Day.Substring(6, 2)
+        TextBox_LetzteKal.Text = strGerätedaten.Substring(4, 2) + "." + "20" + strGerätedaten.Substring(6, 2)
 
-        strDay += Cal_Day.Substring(6, 2)
+        strJahr += strGerätedaten.Substring(6, 2)
 
         ' The next calibration is two years on, so year "23" becomes 2025 and shows as 05.2025. CInt
         ' throws if the two year characters are not digits.
-        strDay = CStr(2000 + CInt(strDay) + 2)                                                                              'Bei Neustart generell nächstes  Kalibrierdatum aktuelles Jahr+2
+        strJahr = CStr(2000 + CInt(strJahr) + 2)                                                                              'Bei Neustart generell nächstes  Kalibrierdatum aktuelles Jahr+2
 
-        TextBox_NächstKal.Text = Cal_Day.Substring(4, 2) + "." + strDay
+        TextBox_NächstKal.Text = strGerätedaten.Substring(4, 2) + "." + strJahr
 
         ProgressBar1.Visible = False
         ProgressBar1.Value = 0
@@ -461,16 +444,16 @@ Fehler:
 
     Private Sub KonfigSendenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KonfigSendenToolStripMenuItem.Click
 
-        Dim iAnz As Integer
+        Dim iFehler As Integer
         Dim iIndex As Integer
-        Dim v As Integer
+        Dim iGerätePrüfsumme As Integer
         Dim iPrüfsumme As UShort = 0
-        Dim abAF(256) As Byte
-        Dim iCount2 As Integer
+        Dim abAntwort(256) As Byte
+        Dim iVersuche As Integer
 
-        iCount2 = 0
+        iVersuche = 0
 
-' Retry point: each attempt rewrites the file, resends and rechecks. iCount2 is shared by the type
+' Retry point: each attempt rewrites the file, resends and rechecks. iVersuche is shared by the type
 ' checks and the plain checksum check, so at most three attempts run in total.
 Neu:
         iPrüfsumme = 0
@@ -495,7 +478,7 @@ Neu:
 
         End If
 
-        iAnz = 0
+        iFehler = 0
         ' Bytes 204..215 are zeroed, so the serial, calibration and checksum bytes from the last
         ' read are not sent back. The local checksum below counts them as zeros.
         Konfig_Daten(204) = 0
@@ -511,9 +494,9 @@ Neu:
         Konfig_Daten(214) = 0
         Konfig_Daten(215) = 0
 
-        TCP_Connect(Konfig_Daten, abAF, iAnz)          ' Konfigurationsdaten senden
+        TCP_Connect(Konfig_Daten, abAntwort, iFehler)          ' Konfigurationsdaten senden
 
-        If iAnz > 0 Then GoTo Abbruch   'Kommunikationsfehler
+        If iFehler > 0 Then GoTo Abbruch   'Kommunikationsfehler
 
 
         ' Prüfsumme aus den Empfangsdatem errechnen
@@ -522,20 +505,14 @@ Neu:
         ProgressBar1.Maximum = Konfig_Daten.Length
         ProgressBar1.Value = 0
 
-        ' The device replies with its checksum in the first two bytes of abAF.
-        Dim x As Byte = abAF(0)
-        Dim y As Byte = abAF(1)
-        Dim z As UShort
-
-        Doppelbyte(x, y, z)
-
-        v = z
+        ' The device replies with its checksum in the first two bytes of abAntwort.
+        Doppelbyte(abAntwort(0), abAntwort(1), iGerätePrüfsumme)
 
 
         ' Unlike when reading, the whole of Konfig_Daten is summed here, including byte 0 and the
         ' zeroed bytes 204..215.
         For iIndex = 0 To Konfig_Daten.Length - 1
-            iPrüfsumme = CType(iPrüfsumme + CType(Konfig_Daten(iIndex), UShort), UShort)
+            iPrüfsumme += Konfig_Daten(iIndex)
             If ProgressBar1.Value < ProgressBar1.Maximum Then
                 ProgressBar1.Value += 1
                 Thread.Sleep(15)
@@ -546,10 +523,10 @@ Neu:
         If Gerätetyp = 2 Then
             ' This uses the same offset scheme as reading. A result that points to the other type
             ' counts as a failed attempt and triggers a retry until the third one.
-            If v = iPrüfsumme Then
+            If iGerätePrüfsumme = iPrüfsumme Then
 
-                iCount2 = iCount2 + 1
-                If iCount2 > 2 Then
+                iVersuche = iVersuche + 1
+                If iVersuche > 2 Then
                     If deu_eng Then
                         MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                     Else
@@ -561,9 +538,9 @@ Neu:
                 Else
                     GoTo Neu
                 End If
-            ElseIf v = iPrüfsumme + 2 Then
-                iCount2 = iCount2 + 1
-                If iCount2 > 2 Then
+            ElseIf iGerätePrüfsumme = iPrüfsumme + 2 Then
+                iVersuche = iVersuche + 1
+                If iVersuche > 2 Then
                     If deu_eng Then
                         MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                     Else
@@ -581,9 +558,9 @@ Neu:
 
         ElseIf Gerätetyp = 3 Then
 
-            If v = iPrüfsumme Then
-                iCount2 = iCount2 + 1
-                If iCount2 > 2 Then
+            If iGerätePrüfsumme = iPrüfsumme Then
+                iVersuche = iVersuche + 1
+                If iVersuche > 2 Then
                     If deu_eng Then
                         MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                     Else
@@ -595,9 +572,9 @@ Neu:
                 Else
                     GoTo Neu
                 End If
-            ElseIf v = iPrüfsumme + 1 Then
-                iCount2 = iCount2 + 1
-                If iCount2 > 2 Then
+            ElseIf iGerätePrüfsumme = iPrüfsumme + 1 Then
+                iVersuche = iVersuche + 1
+                If iVersuche > 2 Then
                     If deu_eng Then
                         MsgBox("Falschen Gerätetyp ausgewählt! Bitte Programm beenden.", MsgBoxStyle.Information)
                     Else
@@ -616,9 +593,9 @@ Neu:
 
         ' A plain mismatch also retries. After the third failed attempt the transmission error is
         ' shown.
-        If v <> iPrüfsumme Then
-            iCount2 = iCount2 + 1
-            If iCount2 > 2 Then
+        If iGerätePrüfsumme <> iPrüfsumme Then
+            iVersuche = iVersuche + 1
+            If iVersuche > 2 Then
                 GoTo Ende
             Else
                 GoTo Neu

@@ -10,12 +10,12 @@ Partial Public Class Multi41
     ''' </summary>
     Private Sub EnglischToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EnglischToolStripMenuItem.Click
         'Gewählte Einstellungen übernehmen, um die Sprache umzustellung
-        Dim ix As Integer
-        Dim it As Integer
+        Dim ig1 As Integer
+        Dim ig2 As Integer
         Dim nmin1 As Integer
         Dim nmin2 As Integer
-        Dim ieinh1 As Integer
-        Dim ieinh2 As Integer
+        Dim inetzart As Integer
+        Dim ieinhstrom As Integer
         Dim ieinhspg As Integer
         Dim istrom1 As Integer
         Dim istrom2 As Integer
@@ -23,38 +23,38 @@ Partial Public Class Multi41
         Dim ieinhw As Integer
         Dim ieinhvar As Integer
         Dim ieinhva As Integer
-        Dim ninom As Integer
+        Dim nvprim As Integer
         Dim nvnom1 As Integer
         Dim nvnom2 As Integer
         Dim nvnom3 As Integer
+        Dim niprim As Integer
         Dim ninom1 As Integer
         Dim ninom2 As Integer
         Dim ninom3 As Integer
-        Dim ninom4 As Integer
-        Dim ncheckvoltage As Boolean
-        Dim ncheckcurrent As Boolean
-        ncheckvoltage = RadioButton_L_N.Checked
-        ncheckcurrent = RadioButton_L_L.Checked
+        Dim ncheckLN As Boolean
+        Dim ncheckLL As Boolean
+        ncheckLN = RadioButton_L_N.Checked
+        ncheckLL = RadioButton_L_L.Checked
         ' Convert.ToInt32 rounds a Decimal to the nearest whole number, with .5 going to the even
         ' neighbour (2.5 gives 2, 3.5 gives 4). Only whole numbers therefore come back from a
         ' switch.
-        ninom = Convert.ToInt32(NumericUpDown_Primärspg.Value)
+        nvprim = Convert.ToInt32(NumericUpDown_Primärspg.Value)
         nvnom1 = Convert.ToInt32(NumericUpDown_SpgL1.Value)
         nvnom2 = Convert.ToInt32(NumericUpDown_SpgL2.Value)
         nvnom3 = Convert.ToInt32(NumericUpDown_SpgL3.Value)
-        ninom1 = Convert.ToInt32(NumericUpDown_Primärstrom.Value)
-        ninom2 = Convert.ToInt32(NumericUpDown_StromL1.Value)
-        ninom3 = Convert.ToInt32(NumericUpDown_StromL2.Value)
-        ninom4 = Convert.ToInt32(NumericUpDown_StromL3.Value)
+        niprim = Convert.ToInt32(NumericUpDown_Primärstrom.Value)
+        ninom1 = Convert.ToInt32(NumericUpDown_StromL1.Value)
+        ninom2 = Convert.ToInt32(NumericUpDown_StromL2.Value)
+        ninom3 = Convert.ToInt32(NumericUpDown_StromL3.Value)
         ' Selections are kept as positions, not as texts, because the texts change with the
         ' language. A position only means the same choice if both language lists keep the same
         ' order.
-        ix = ComboBox_G1.SelectedIndex
-        it = ComboBox_G2.SelectedIndex
+        ig1 = ComboBox_G1.SelectedIndex
+        ig2 = ComboBox_G2.SelectedIndex
         nmin1 = ComboBox_G1Min.SelectedIndex
         nmin2 = ComboBox_G2Min.SelectedIndex
-        ieinh1 = ComboBox_Netzart_Auswahl.SelectedIndex
-        ieinh2 = ComboBox_Eingangsstrom.SelectedIndex
+        inetzart = ComboBox_Netzart_Auswahl.SelectedIndex
+        ieinhstrom = ComboBox_Eingangsstrom.SelectedIndex
         ieinhspg = ComboBox_Eingangsspg.SelectedIndex
         istrom1 = ComboBox_StromL1.SelectedIndex
         istrom2 = ComboBox_StromL2.SelectedIndex
@@ -160,7 +160,7 @@ Partial Public Class Multi41
             Label_Info.Text = "Note, the hysteresis of the limit value outputs is about 4% from then limit value!" + System.Environment.NewLine + System.Environment.NewLine + "Note, the weight of the impulses/kWh/kvarh should be divided by the transmission ratio (Kn)" + System.Environment.NewLine +
                 "of the current and voltage transformer used (e. g. current transformer 100/5 A => Kn = 20," + System.Environment.NewLine +
                 "set weighting 1000 impulses / 20 = 50 impulses/kWh/kvarh)."
-            ' The four network types are restored through ieinh1 by position. The German list
+            ' The four network types are restored through inetzart by position. The German list
             ' below must keep this order.
             ComboBox_Netzart_Auswahl.Items.Clear()
             ComboBox_Netzart_Auswahl.Items.Add("alternating current")
@@ -175,8 +175,8 @@ Partial Public Class Multi41
             Label15.Text = "Current L3"
             'Options Eingangsstrom
             ComboBox_Eingangsstrom.BeginUpdate()
-            ' Four entries in both languages, in the same order, because ieinh2 is written back by
-            ' position.
+            ' Four entries in both languages, in the same order, because ieinhstrom is written back
+            ' by position.
             ComboBox_Eingangsstrom.Items.Clear()
             ComboBox_Eingangsstrom.Items.Add("direct, max. 2A")
             ComboBox_Eingangsstrom.Items.Add("direct, max. 6A")
@@ -847,14 +847,14 @@ Partial Public Class Multi41
         ' ArgumentOutOfRangeException, so every refilled list must keep the same number of entries
         ' in both languages. Each assignment that changes the index raises SelectedIndexChanged,
         ' so any handler for these lists runs during the restore.
-        ComboBox_G1.SelectedIndex = ix
-        ComboBox_G2.SelectedIndex = it
+        ComboBox_G1.SelectedIndex = ig1
+        ComboBox_G2.SelectedIndex = ig2
         ' G1Min, the StromL lists and the unit lists are not refilled in either branch. Writing
         ' their saved index back leaves them as they were.
         ComboBox_G1Min.SelectedIndex = nmin1
         ComboBox_G2Min.SelectedIndex = nmin2
-        ComboBox_Netzart_Auswahl.SelectedIndex = ieinh1
-        ComboBox_Eingangsstrom.SelectedIndex = ieinh2
+        ComboBox_Netzart_Auswahl.SelectedIndex = inetzart
+        ComboBox_Eingangsstrom.SelectedIndex = ieinhstrom
         ComboBox_Eingangsspg.SelectedIndex = ieinhspg
         ComboBox_StromL1.SelectedIndex = istrom1
         ComboBox_StromL2.SelectedIndex = istrom2
@@ -865,19 +865,19 @@ Partial Public Class Multi41
         ' Setting Value outside the control's Minimum to Maximum throws
         ' ArgumentOutOfRangeException. A value rounded from inside whole-number bounds stays
         ' inside them.
-        NumericUpDown_Primärspg.Value = ninom
+        NumericUpDown_Primärspg.Value = nvprim
         NumericUpDown_SpgL1.Value = nvnom1
         NumericUpDown_SpgL2.Value = nvnom2
         NumericUpDown_SpgL3.Value = nvnom3
-        NumericUpDown_Primärstrom.Value = ninom1
-        NumericUpDown_StromL1.Value = ninom2
-        NumericUpDown_StromL2.Value = ninom3
-        NumericUpDown_StromL3.Value = ninom4
+        NumericUpDown_Primärstrom.Value = niprim
+        NumericUpDown_StromL1.Value = ninom1
+        NumericUpDown_StromL2.Value = ninom2
+        NumericUpDown_StromL3.Value = ninom3
 
         ' The radio buttons are written back after the lists and numbers. Any change made to them
         ' while the lists were refilled or restored is overwritten with the saved states.
-        RadioButton_L_N.Checked = ncheckvoltage
-        RadioButton_L_L.Checked = ncheckcurrent
+        RadioButton_L_N.Checked = ncheckLN
+        RadioButton_L_L.Checked = ncheckLL
         If Gerätetyp = 2 Then
             ' The output lists are restored by text, not by position. Aus1 to Aus4 were already
             ' translated into the new language above. This happens only for Gerätetyp = 2, the

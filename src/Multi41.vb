@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.IO.Ports
 
 
 Partial Public Class Multi41
@@ -54,7 +53,7 @@ Partial Public Class Multi41
     ''' cancels the close. Yes ends the whole process with End, so every other open window closes
     ''' too. deu_eng False shows the English text and True the German text.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Multi41_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If deu_eng = False Then
             If MsgBox("Note, any data not saved will be lost!" & vbLf & "Do you want to close the program?", (MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Critical)) = MsgBoxResult.No Then
@@ -72,7 +71,7 @@ Partial Public Class Multi41
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Multi41_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' For device type 3 the outputs tab is removed, and the title and host hint are set for
         ' that type.
         If Gerätetyp = 3 Then
@@ -233,26 +232,23 @@ Partial Public Class Multi41
                 Exit Sub
             End If
 
-            Dim AS1 As String
+            Dim Textinhalt As String
             If My.Computer.FileSystem.FileExists(dateiname) Then
-                AS1 = My.Computer.FileSystem.ReadAllText(dateiname)
+                Textinhalt = My.Computer.FileSystem.ReadAllText(dateiname)
 
                 dateiname = ""
                 ' Shorter text is replaced by four spaces so the substrings below stay in range.
                 ' Description and serial then come out blank.
-                If AS1.Length < 4 Then AS1 = "    "
+                If Textinhalt.Length < 4 Then Textinhalt = "    "
 
-
-                Dim test As Integer = Len(AS1)
 
                 ' Everything before the last four characters is the description, less the
                 ' padding and line break written by Save.
-                dateiname = AS1.Substring(0, test - 4)
-                dateiname = Microsoft.VisualBasic.Left(AS1, test - 4)
+                dateiname = Microsoft.VisualBasic.Left(Textinhalt, Len(Textinhalt) - 4)
 
                 TextBox1.Text = dateiname.TrimEnd()
                 dateiname = ""
-                dateiname = AS1.Substring(AS1.Length - 4, 4)
+                dateiname = Textinhalt.Substring(Textinhalt.Length - 4, 4)
 
                 TextBox_Seriennr.Text = dateiname
 
