@@ -62,10 +62,10 @@ Public Class GeraetTests
                                                          Werte.AddRange({"ComboBox_Aus1", 4, "ComboBox_Aus2", 9, "ComboBox_Aus3", 0, "ComboBox_Aus4", 6})
                                                      End If
                                                      For i = 0 To Werte.Count - 1 Step 2
-                                                         Dim Steuer As Object = Feld(Werte(i))
-                                                         If TypeOf Steuer Is ComboBox Then Steuer.SelectedIndex = Werte(i + 1)
-                                                         If TypeOf Steuer Is NumericUpDown Then Steuer.Value = Werte(i + 1)
-                                                         If TypeOf Steuer Is RadioButton Then Steuer.Checked = Werte(i + 1)
+                                                         Dim Steuerelement As Object = Feld(Werte(i))
+                                                         If TypeOf Steuerelement Is ComboBox Then Steuerelement.SelectedIndex = Werte(i + 1)
+                                                         If TypeOf Steuerelement Is NumericUpDown Then Steuerelement.Value = Werte(i + 1)
+                                                         If TypeOf Steuerelement Is RadioButton Then Steuerelement.Checked = Werte(i + 1)
                                                      Next
                                                      Dim Gesendet = Einstellungen()
                                                      For Each Name In Vorgabe.Keys
