@@ -173,7 +173,7 @@ Partial Public Class Form1
 
             Dim Laenge As Long
             Dim i As Integer
-            Konfig_Daten = My.Computer.FileSystem.ReadAllBytes(OpenFileDialog1.FileName)
+            Dim Dateiinhalt As Byte() = My.Computer.FileSystem.ReadAllBytes(OpenFileDialog1.FileName)
 
             Laenge = Len(OpenFileDialog1.FileName)
 
@@ -183,10 +183,10 @@ Partial Public Class Form1
 
             dateiname += "txt"
 
-            ' Checked before the text file or Datei_Lesen is touched, so a wrong file leaves the
-            ' form fields as they were. Clearing the name makes a later Speichern ask for a new
-            ' name instead of overwriting the rejected file.
-            If Konfig_Daten(0) <> 238 Then
+            ' Checked before the text file, Konfig_Daten or Datei_Lesen is touched, so a wrong file
+            ' leaves the configuration and the form fields as they were. Clearing the name makes a
+            ' later Speichern ask for a new name instead of overwriting the rejected file.
+            If Dateiinhalt(0) <> 238 Then
                 OpenFileDialog1.FileName = ""
                 If deu_eng Then
                     MsgBox("Falsches Dateiformat!", MsgBoxStyle.Information)
@@ -195,6 +195,7 @@ Partial Public Class Form1
                 End If
                 Exit Sub
             End If
+            Konfig_Daten = Dateiinhalt
 
             ' A missing text file only gives a warning. The configuration is still loaded, and the
             ' description and serial number keep their current contents.

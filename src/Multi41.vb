@@ -210,8 +210,8 @@ Partial Public Class Multi41
         End If
         OpenFileDialog1.InitialDirectory = path
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' ReadAllBytes replaces the whole array, so its length follows the file.
-            Konfig_Daten = My.Computer.FileSystem.ReadAllBytes(OpenFileDialog1.FileName)
+            ' Read into a local array first; Konfig_Daten takes it only after the marker check.
+            Dim Dateiinhalt As Byte() = My.Computer.FileSystem.ReadAllBytes(OpenFileDialog1.FileName)
             Dim S As String = OpenFileDialog1.FileName
             Dim I As Integer = Len(S)
             dateiname = ""
@@ -222,7 +222,7 @@ Partial Public Class Multi41
             ' The first byte must be the 238 marker written by Save. On a mismatch nothing is
             ' loaded, and the remembered name is cleared so a later Save asks for a new file
             ' instead of overwriting this one.
-            If Konfig_Daten(0) <> 238 Then
+            If Dateiinhalt(0) <> 238 Then
                 OpenFileDialog1.FileName = ""
                 If deu_eng = True Then
                     MsgBox("Falsches Dateiformat!", vbInformation)
@@ -231,6 +231,7 @@ Partial Public Class Multi41
                 End If
                 Exit Sub
             End If
+            Konfig_Daten = Dateiinhalt
 
             Dim Textinhalt As String
             If My.Computer.FileSystem.FileExists(dateiname) Then

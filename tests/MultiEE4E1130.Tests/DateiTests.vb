@@ -70,7 +70,7 @@ Public Class DateiTests
     Public Sub Falsches_Dateiformat_aendert_nichts(Typ As Integer)
         Dim Pfad = Ordner()
         Dim Falsch = Path.Combine(Pfad, "falsch.mkg")
-        File.WriteAllBytes(Falsch, New Byte(215) {})
+        File.WriteAllText(Falsch, "Dies ist keine Konfiguration")
         Ausfuehren(Sub()
                        Starten(Typ)
                        Dim Vorher = Einstellungen()
@@ -80,6 +80,10 @@ Public Class DateiTests
                        End Using
                        Assert.Equal(Vorher, Einstellungen())
                        Assert.Equal(Titel(Typ), Hauptfenster().Text)
+                       Using New Dialoge(Datei:=Path.Combine(Pfad, "neu.mkg"))
+                           Feld("SpeichernunterToolStripMenuItem1").PerformClick()
+                       End Using
+                       Assert.Equal(216, File.ReadAllBytes(Path.Combine(Pfad, "neu.mkg")).Length)
                    End Sub)
     End Sub
 
